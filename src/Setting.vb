@@ -88,7 +88,7 @@ Public Class Setting
     End Property
 
     ' 請求書フィールド
-    Private _SeikyuAnnaiStr As String
+    Private _SeikyuAnnaiStr As String = "下記の通りご請求申し上げます。"
     Public Property SeikyuAnnaiStr() As String
         Get
             ' The field must have been set before this is read, because Replace is called on it.
@@ -104,7 +104,7 @@ Public Class Setting
     End Property
 
     '送り状フィールド：タイトル
-    Private _SeikyuOkurijoTitleStr As String
+    Private _SeikyuOkurijoTitleStr As String = "請求書送付のご案内"
     Public Property SeikyuOkurijoTitleStr() As String
         Get
             Return _SeikyuOkurijoTitleStr
@@ -115,7 +115,7 @@ Public Class Setting
     End Property
 
     '送り状フィールド：案内文
-    Private _SeikyuOkurijoAnnaiStr As String
+    Private _SeikyuOkurijoAnnaiStr As String = "拝啓　時下ますますご清栄のこととお慶び申し上げます。" & vbLf & "平素は格別のご高配を賜り、厚く御礼申し上げます。" & vbLf & "下記の書類をお送りいたしますので、ご査収のほどよろしくお願い申し上げます。"
     Public Property SeikyuOkurijoAnnaiStr() As String
         Get
             Return _SeikyuOkurijoAnnaiStr.Replace(vbLf, vbCrLf)
@@ -127,7 +127,7 @@ Public Class Setting
     End Property
 
     '送り状フィールド：備考
-    Private _SeikyuOkurijoMemoStr As String
+    Private _SeikyuOkurijoMemoStr As String = String.Empty
     Public Property SeikyuOkurijoMemoStr() As String
         Get
             ' Same LF storage and CRLF reading as SeikyuAnnaiStr.
@@ -251,7 +251,7 @@ Public Class Setting
 
     ' 請求書フィールド
     ' 消費税・値引率計算区分フィールド
-    Private _ZeiKbn As Constant.ZeiKbn
+    Private _ZeiKbn As Constant.ZeiKbn = Constant.ZeiKbn.Soto
     Public Property ZeiKbn() As Constant.ZeiKbn
         Get
             Return _ZeiKbn
@@ -261,7 +261,7 @@ Public Class Setting
         End Set
     End Property
 
-    Private _ZeiMarumeKbn As Constant.MarumeKbn
+    Private _ZeiMarumeKbn As Constant.MarumeKbn = Constant.MarumeKbn.Kirisute
     Public Property ZeiMarumeKbn() As Constant.MarumeKbn
         Get
             Return _ZeiMarumeKbn
@@ -271,7 +271,7 @@ Public Class Setting
         End Set
     End Property
 
-    Private _KinMarumeKbn As Constant.MarumeKbn
+    Private _KinMarumeKbn As Constant.MarumeKbn = Constant.MarumeKbn.Shishagonyu
     Public Property KinMarumeKbn() As Constant.MarumeKbn
         Get
             Return _KinMarumeKbn
