@@ -84,7 +84,7 @@ Public Class CsTextBox
     ''' 色を設定します。
     ''' </summary>
     ''' <remarks></remarks>
-    Public Shadows Property ForeColor() As Color
+    Public Shadows Property ForeColor() As Color Implements IBodyColorOwnerDraw.ForeColor
         Get
             Return MyBase.ForeColor
         End Get
@@ -97,7 +97,7 @@ Public Class CsTextBox
     ''' 色を設定します。
     ''' </summary>
     ''' <remarks></remarks>
-    Public Shadows Property BackColor() As Color
+    Public Shadows Property BackColor() As Color Implements IBodyColorOwnerDraw.BackColor
         Get
             Return MyBase.BackColor
         End Get

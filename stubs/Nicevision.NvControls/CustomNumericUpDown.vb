@@ -1,0 +1,18 @@
+' Stand-in for the outside library Nicevision.NvControls: its up-down box.
+Public Class CustomNumericUpDown
+    Inherits NumericUpDown
+    Implements CustomInterface.IEnterToNextControl
+
+    Public Property IsEnterToNextControl() As Boolean Implements CustomInterface.IEnterToNextControl.IsEnterToNextControl
+
+    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+        EnterKey.OnKeyDown(Me, IsEnterToNextControl, e)
+        MyBase.OnKeyDown(e)
+    End Sub
+
+    Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+        EnterKey.OnKeyPress(IsEnterToNextControl, e)
+        MyBase.OnKeyPress(e)
+    End Sub
+
+End Class
