@@ -1,4 +1,4 @@
-Imports DsData
+Imports KantanSeikyusho.DsData
 
 Public Class RptFsAtena
 
