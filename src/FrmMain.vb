@@ -136,6 +136,8 @@ Public Class FrmMain
         SetControlCondition(_SeikyuHedRow)
         'タブ初期設定
         TabControl1.SelectedTab = tpgSeikyusho
+        'お知らせ取得
+        bgwAnnai.RunWorkerAsync()
 
     End Sub
 
@@ -187,6 +189,18 @@ Public Class FrmMain
     Private Sub picCM_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picCM.Click
         Cursor.Current = Cursors.WaitCursor
         System.Diagnostics.Process.Start("http://shop.example/shop/html/")
+    End Sub
+
+    Private Sub bgwAnnai_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwAnnai.DoWork
+        e.Result = New WsAnnai.Annai().GetAnnai()
+    End Sub
+
+    Private Sub bgwAnnai_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwAnnai.RunWorkerCompleted
+        ' When the service can't be reached the link stays empty.
+        If e.Error Is Nothing Then
+            lnkAnnai.Text = CType(e.Result, String())(0)
+            lnkAnnai.Tag = CType(e.Result, String())(1)
+        End If
     End Sub
 
 #Region "表示内容設定"

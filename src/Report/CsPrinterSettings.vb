@@ -15,6 +15,24 @@ Namespace Report
         '外枠オフセット量
         Private _OffsetMargin As Point
 
+        'Mono では Duplex が 0 (未定義値) になり XML 保存できないため既定値にする
+        Public Sub New()
+            If Not [Enum].IsDefined(GetType(System.Drawing.Printing.Duplex), Duplex) Then Duplex = System.Drawing.Printing.Duplex.Default
+        End Sub
+
+        'Mono では読込のたびに用紙・給紙・解像度の一覧が追加され増え続けるため、それらは保存しない
+        Private Shared _Serializer As System.Xml.Serialization.XmlSerializer
+        Public Shared Function Serializer() As System.Xml.Serialization.XmlSerializer
+            If _Serializer Is Nothing Then
+                Dim ov As New System.Xml.Serialization.XmlAttributeOverrides()
+                For Each nm As String In {"PaperSizes", "PaperSources", "PrinterResolutions"}
+                    ov.Add(GetType(System.Drawing.Printing.PrinterSettings), nm, New System.Xml.Serialization.XmlAttributes() With {.XmlIgnore = True})
+                Next
+                _Serializer = New System.Xml.Serialization.XmlSerializer(GetType(CsPrinterSettings), ov)
+            End If
+            Return _Serializer
+        End Function
+
         ''' <summary>
         ''' Both equals Atena Or Naiyo (1 Or 2 = 3), so the values can be tested as bit flags.
         ''' </summary>

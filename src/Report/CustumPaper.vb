@@ -48,6 +48,8 @@ Public Class CustumPaper
   ''' <summary>ユーザー用紙を作成する</summary>
   ''' <returns>True:作成完了  False:作成Error</returns>
   Public Shared Function MakeCustomPaper(ByVal sPrinterNm As String, ByVal sPaperName As String, ByVal paperSize_mm As Size) As Boolean
+    'winspool の無い環境(Mono)では作成できない
+    If Environment.OSVersion.Platform <> PlatformID.Win32NT Then Return False
 
     Dim defs As New PRINTER_DEFAULTS()
     defs.pDatatype = Nothing

@@ -264,6 +264,10 @@ Public Class FrmPrintDialog
                 End If
             Next
         End If
+        '用紙種別で見つからない場合(Mono は長形3号を種別で返さない)はサイズで探す
+        If paperSize Is Nothing AndAlso reportPaper.PaperName IsNot Nothing Then
+            paperSize = (From ps As Printing.PaperSize In _PrinterSettings.PaperSizes Where ps.Width = reportPaper.PaperSize_inch100.Width AndAlso ps.Height = reportPaper.PaperSize_inch100.Height).FirstOrDefault()
+        End If
         Return paperSize
     End Function
 
@@ -283,7 +287,7 @@ Public Class FrmPrintDialog
         ' file.
         Using fs As New IO.FileStream(filePath, IO.FileMode.Create, IO.FileAccess.Write)
             Dim serializer As System.Xml.Serialization.XmlSerializer = _
-            New System.Xml.Serialization.XmlSerializer(GetType(CsPrinterSettings))
+            CsPrinterSettings.Serializer()
 
             serializer.Serialize(fs, _PrinterSettings)
             fs.Close()
@@ -304,7 +308,7 @@ Public Class FrmPrintDialog
         Using fs As New IO.FileStream(filePath, IO.FileMode.Open, IO.FileAccess.Read)
             Try
                 Dim serializer As System.Xml.Serialization.XmlSerializer = _
-                New System.Xml.Serialization.XmlSerializer(GetType(CsPrinterSettings))
+                CsPrinterSettings.Serializer()
 
                 'シリアル化されたオブジェクトを逆シリアル化する
                 Dim obj As Object = serializer.Deserialize(fs)
