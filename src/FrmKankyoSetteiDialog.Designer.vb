@@ -142,7 +142,6 @@ Partial Class FrmKankyoSetteiDialog
         Me.nudDecPlacesSuu.Name = "nudDecPlacesSuu"
         Me.nudDecPlacesSuu.Size = New System.Drawing.Size(50, 19)
         Me.nudDecPlacesSuu.TabIndex = 4
-        Me.nudDecPlacesSuu.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'lblDecPlacesTanka
         '
@@ -160,7 +159,6 @@ Partial Class FrmKankyoSetteiDialog
         Me.nudDecPlacesTanka.Name = "nudDecPlacesTanka"
         Me.nudDecPlacesTanka.Size = New System.Drawing.Size(50, 19)
         Me.nudDecPlacesTanka.TabIndex = 5
-        Me.nudDecPlacesTanka.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'lblZeiKbn
         '
@@ -172,6 +170,7 @@ Partial Class FrmKankyoSetteiDialog
         '
         'cboZeiKbn
         '
+        Me.cboZeiKbn.DisplayMember = "Name"
         Me.cboZeiKbn.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboZeiKbn.IsEnterToNextControl = True
         Me.cboZeiKbn.Location = New System.Drawing.Point(130, 362)
@@ -189,6 +188,7 @@ Partial Class FrmKankyoSetteiDialog
         '
         'cboZeiMarumeKbn
         '
+        Me.cboZeiMarumeKbn.DisplayMember = "Name"
         Me.cboZeiMarumeKbn.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboZeiMarumeKbn.IsEnterToNextControl = True
         Me.cboZeiMarumeKbn.Location = New System.Drawing.Point(130, 388)
@@ -206,6 +206,7 @@ Partial Class FrmKankyoSetteiDialog
         '
         'cboKinMarumeKbn
         '
+        Me.cboKinMarumeKbn.DisplayMember = "Name"
         Me.cboKinMarumeKbn.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboKinMarumeKbn.IsEnterToNextControl = True
         Me.cboKinMarumeKbn.Location = New System.Drawing.Point(130, 414)
@@ -283,12 +284,16 @@ Partial Class FrmKankyoSetteiDialog
         '
         'cboBodyColor
         '
+        Me.cboBodyColor.ColorMember1 = "HeaderBackColor"
+        Me.cboBodyColor.ColorMember2 = "AlternateBackColor"
+        Me.cboBodyColor.DisplayMember = "PtnNm"
         Me.cboBodyColor.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboBodyColor.IsEnterToNextControl = True
         Me.cboBodyColor.Location = New System.Drawing.Point(130, 518)
         Me.cboBodyColor.Name = "cboBodyColor"
         Me.cboBodyColor.Size = New System.Drawing.Size(200, 20)
         Me.cboBodyColor.TabIndex = 12
+        Me.cboBodyColor.ValueMember = "PtnCd"
         '
         'cmdOk
         '

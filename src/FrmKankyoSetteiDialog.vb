@@ -20,10 +20,6 @@ Public Class FrmKankyoSetteiDialog
         ' 明細の色は色パターン一覧から選ぶ
         Dim colorPatternList As New ColorPattern.ColorPatternList
         colorPatternList.Load()
-        Me.cboBodyColor.DisplayMember = "PtnNm"
-        Me.cboBodyColor.ValueMember = "PtnCd"
-        Me.cboBodyColor.ColorMember1 = "HeaderBackColor"
-        Me.cboBodyColor.ColorMember2 = "AlternateBackColor"
         Me.cboBodyColor.DataSource = colorPatternList
 
         With Setting.Instance

@@ -110,8 +110,9 @@ Public Class FrmMain
                 'アプリケーション終了
                 RemoveHandler Me.FormClosing, AddressOf Me.FrmMain_FormClosing
                 ' The closing handler is detached first so that exiting after a failed read does
-                ' not run WriteXml and overwrite the data file with the partly loaded set.
-                Application.Exit()
+                ' not run WriteXml and overwrite the data file with the partly loaded set. Exit runs
+                ' once the message loop has started, so that it also ends Application.Run under Mono.
+                Me.BeginInvoke(New MethodInvoker(AddressOf Application.Exit))
             End Try
         End If
 
@@ -620,7 +621,7 @@ Public Class FrmMain
         '削除→選択されたツリービューを選択状態
         RemoveHandler TreeView1.AfterSelect, AddressOf Me.TreeView1_AfterSelect
         TreeView1.SelectedNode = FindTreeViewNode(_SeikyuHedRow.TokCd, _SeikyuHedRow.BunshoKbn, _SeikyuHedRow.BunshoCd)
-        TreeView1.Nodes.Remove(TreeView1.SelectedNode)
+        TreeView1.SelectedNode.Remove()
 
         If TreeView1.SelectedNode.Level = 0 Then
             TreeView1.SelectedNode = FindTreeViewNode(_SeikyuHedRow.TokCd, -1, -1)

@@ -191,6 +191,7 @@ Partial Class FrmTokDialog
         '
         'cboZeiKbn
         '
+        Me.cboZeiKbn.DisplayMember = "Name"
         Me.cboZeiKbn.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboZeiKbn.IsEnterToNextControl = True
         Me.cboZeiKbn.Location = New System.Drawing.Point(100, 196)
@@ -208,6 +209,7 @@ Partial Class FrmTokDialog
         '
         'cboZeiMarumeKbn
         '
+        Me.cboZeiMarumeKbn.DisplayMember = "Name"
         Me.cboZeiMarumeKbn.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboZeiMarumeKbn.IsEnterToNextControl = True
         Me.cboZeiMarumeKbn.Location = New System.Drawing.Point(100, 222)
@@ -225,6 +227,7 @@ Partial Class FrmTokDialog
         '
         'cboKinMarumeKbn
         '
+        Me.cboKinMarumeKbn.DisplayMember = "Name"
         Me.cboKinMarumeKbn.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboKinMarumeKbn.IsEnterToNextControl = True
         Me.cboKinMarumeKbn.Location = New System.Drawing.Point(100, 248)
@@ -242,6 +245,7 @@ Partial Class FrmTokDialog
         '
         'cboPrnTypeKbn
         '
+        Me.cboPrnTypeKbn.DisplayMember = "Name"
         Me.cboPrnTypeKbn.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboPrnTypeKbn.IsEnterToNextControl = True
         Me.cboPrnTypeKbn.Location = New System.Drawing.Point(100, 274)

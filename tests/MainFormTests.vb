@@ -1,0 +1,272 @@
+Imports KantanSeikyusho
+Imports KantanSeikyusho.Common.Constant
+
+''' <summary>The jobs of the main window, through FrmMain as Main creates it.</summary>
+Public Class MainFormTests
+    Implements IDisposable
+
+    Private _frm As FrmMain
+
+    Public Sub New()
+        TestEnv.Prepare()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If _frm IsNot Nothing AndAlso Not _frm.IsDisposed Then
+            _frm.Dispose()
+        End If
+    End Sub
+
+    ''' <summary>Data.xml with two companies, two customers and their invoices, as a later start finds it.</summary>
+    Private Shared Sub Seed()
+        TestEnv.FreshData(True)
+        Setting.Instance.ZeiChangeDate = #10/1/2019#
+        Setting.Instance.OldZeiritsu = 8D
+        Setting.Instance.NewZeiritsu = 10D
+        Setting.Save()
+        Dim ds As New DsData
+        For cd As Integer = 1 To 2
+            Dim j As DsData.JishaRow = ds.Jisha.NewJishaRow()
+            j.JishaCd = cd
+            j.DefaultFlg = (cd = 1)
+            j.JishaNm1 = If(cd = 1, "本社", "支店")
+            ds.Jisha.AddJishaRow(j)
+        Next
+        AddTok(ds, 1, "アオバ", "あおば商事", PrnTypeKbn.Fusho)
+        AddTok(ds, 2, "サクラ", "さくら工業", PrnTypeKbn.Hagaki)
+        AddInvoice(ds, 1, 1, Today.AddDays(-10), "保守", 3D, 1000D)
+        AddInvoice(ds, 2, 2, #1/10/2020#, "古い請求", 1D, 500D)
+        Directory.CreateDirectory(Path.GetDirectoryName(FrmMain.DATA_PATH))
+        ds.WriteXml(FrmMain.DATA_PATH)
+    End Sub
+
+    Private Shared Sub AddTok(ds As DsData, cd As Integer, kana As String, name As String, prn As PrnTypeKbn)
+        Dim t As DsData.TokRow = ds.Tok.NewTokRow()
+        t.TokCd = cd
+        t.TokKana = kana
+        t.TokNm1 = name
+        t.ZeiKbn = ZeiKbn.Soto.Cd
+        t.ZeiMarumeKbn = MarumeKbn.Kirisute.Cd
+        t.KinMarumeKbn = MarumeKbn.Kirisute.Cd
+        t.PrnTypeKbn = prn.Cd
+        ds.Tok.AddTokRow(t)
+    End Sub
+
+    Private Shared Sub AddInvoice(ds As DsData, cd As Integer, tokCd As Integer, day As Date, kenmei As String, suu As Decimal, tanka As Decimal)
+        Dim h As DsData.SeikyuHedRow = ds.SeikyuHed.NewSeikyuHedRow()
+        h.BunshoKbn = 1
+        h.BunshoCd = cd
+        h.TokCd = tokCd
+        h.JishaCd = 1
+        h.BunshoDate = day
+        h.Kenmei = kenmei
+        h.AnnaiStr = "案内"
+        h.ZeiKbn = ZeiKbn.Soto.Cd
+        h.ZeiMarumeKbn = MarumeKbn.Kirisute.Cd
+        h.KinMarumeKbn = MarumeKbn.Kirisute.Cd
+        h.ZeiNukiKin = suu * tanka
+        h.ZeiKin = suu * tanka / 10
+        ds.SeikyuHed.AddSeikyuHedRow(h)
+        Dim b As DsData.SeikyuBodyRow = ds.SeikyuBody.NewSeikyuBodyRow()
+        b.BunshoKbn = 1
+        b.BunshoCd = cd
+        b.GyoNo = 1
+        b.HinNm = kenmei
+        b.MeiSuu = suu
+        b.MeiTanka = tanka
+        b.MeiKin = suu * tanka
+        ds.SeikyuBody.AddSeikyuBodyRow(b)
+    End Sub
+
+    ''' <summary>Starts the window as Main does (settings loaded first, then FrmMain shown).</summary>
+    Private Function Start() As FrmMain
+        Setting.Load()
+        _frm = New FrmMain(False)
+        _frm.Show()
+        Application.DoEvents()
+        Return _frm
+    End Function
+
+    Private Shared Function NodeTexts(frm As FrmMain) As String
+        Return String.Join(";", frm.TreeView1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text & "[" & String.Join(",", n.Nodes.Cast(Of TreeNode).Select(Function(c) c.Text)) & "]"))
+    End Function
+
+    Private Shared Function FindNode(frm As FrmMain, text As String) As TreeNode
+        For Each n As TreeNode In frm.TreeView1.Nodes
+            If n.Text = text Then Return n
+            For Each c As TreeNode In n.Nodes
+                If c.Text.EndsWith(text) Then Return c
+            Next
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Types into a line cell and leaves it, as a user moving on with the mouse does.</summary>
+    Private Shared Sub Type(box As Control, text As String, Optional nextBox As Control = Nothing)
+        box.Focus()
+        box.Text = text
+        If nextBox Is Nothing Then nextBox = box.Parent.Controls.Find("txtNo_1", False)(0)
+        nextBox.Focus()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Closes the window as its close box does. Mono validates every field on close, and the
+    ''' empty tax box of a new invoice then switches it to included tax, so the unsaved-input
+    ''' question may come: it is answered Yes.
+    ''' </summary>
+    Private Shared Sub CloseMain(frm As FrmMain)
+        Using TestEnv.WhenModal(Sub(f) f.DialogResult = DialogResult.Yes)
+            frm.Close()
+            Application.DoEvents()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FirstStartAsksForSettingsAndKeepsThem()
+        TestEnv.FreshData(False)
+        Dim asked As Boolean
+        TestEnv.WhenModal(Sub(f)
+                              Dim dlg As FrmKankyoSetteiDialog = DirectCast(f, FrmKankyoSetteiDialog)
+                              asked = True
+                              dlg.txtSeikyuAnnaiStr.Text = "毎度ありがとうございます。" & vbCrLf & "下記の通り"
+                              dlg.cmdOk.PerformClick()
+                          End Sub)
+        Dim frm As FrmMain = Start()
+        TestEnv.WaitFor(Function() Setting.IsExistFile())
+        Assert.True(asked)
+        Assert.Equal("毎度ありがとうございます。" & vbCrLf & "下記の通り", frm.ucSeikyu.lblAnnai.Text)
+        Setting.Load()
+        Assert.Equal("毎度ありがとうございます。" & vbCrLf & "下記の通り", Setting.Instance.SeikyuAnnaiStr)
+    End Sub
+
+    <Fact>
+    Public Sub DataKeptBetweenRunsAndBrokenFilesAnswered()
+        Seed()
+        Dim frm As FrmMain = Start()
+        TestEnv.WhenModal(Sub(f)
+                              Dim dlg As FrmTokDialog = DirectCast(f, FrmTokDialog)
+                              dlg.txtTokKana.Text = "ナカノ"
+                              dlg.txtTokNm1.Text = "中野商店"
+                              dlg.cmdOk.PerformClick()
+                          End Sub)
+        frm.cmdTokAdd.PerformClick()
+        Assert.NotNull(FindNode(frm, "中野商店"))
+        CloseMain(frm)
+        frm = Start()
+        Assert.Equal(3, frm.Data.Tok.Rows.Count)
+        Assert.NotNull(FindNode(frm, "中野商店"))
+        CloseMain(frm)
+
+        File.WriteAllText(Setting.XMLPATH, "<Setting>")
+        Dim message As String = Nothing
+        TestEnv.WhenModal(Sub(f)
+                              message = TestEnv.MessageText(f)
+                              f.DialogResult = DialogResult.OK
+                          End Sub)
+        Setting.Load()
+        Assert.StartsWith(KantanSeikyusho.Common.MsgText.Default.ErrSettingReadXml, message)
+        Assert.True(Setting.Instance.ZeiKbn = ZeiKbn.Soto)
+        Setting.Save()
+
+        ' A broken Data.xml: the program itself is started, and its message box answered.
+        File.WriteAllText(FrmMain.DATA_PATH, "<DsData><Tok>")
+        Dim before() As String = TestEnv.Xdotool("search --name ^KantanSeikyusho$").Split(ControlChars.Lf)
+        Dim info As New ProcessStartInfo("mono", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "KantanSeikyusho.exe")) With {.UseShellExecute = False}
+        Using program As Process = Process.Start(info)
+            Dim box As String = Nothing
+            TestEnv.WaitFor(Function()
+                                box = TestEnv.Xdotool("search --name ^KantanSeikyusho$").Split(ControlChars.Lf).Except(before).FirstOrDefault(Function(id) id <> "")
+                                Return box IsNot Nothing
+                            End Function)
+            TestEnv.Xdotool("key --window " & box & " Return")
+            Assert.True(program.WaitForExit(10000))
+        End Using
+        Assert.Equal("<DsData><Tok>", File.ReadAllText(FrmMain.DATA_PATH))
+    End Sub
+
+    <Fact>
+    Public Sub TreeFiltersByKanaAndDateAndLoadsInvoice()
+        Seed()
+        Dim frm As FrmMain = Start()
+        Assert.Equal("あおば商事[新規," & Today.AddDays(-10).ToString("yyyy/MM/dd") & "　保守];さくら工業[新規]", NodeTexts(frm))
+        frm.dtpFrom.Value = #1/1/2020#
+        Assert.Equal("さくら工業[新規,2020/01/10　古い請求]", NodeTexts(frm).Split(";"c)(1))
+        frm.rdoTokKana_Sa.Checked = True
+        Assert.Equal("さくら工業[新規,2020/01/10　古い請求]", NodeTexts(frm))
+
+        frm.TreeView1.SelectedNode = FindNode(frm, "古い請求")
+        Assert.Equal(2, frm.SeikyuHedRow.BunshoCd)
+        Assert.Equal("古い請求", frm.ucSeikyu.txtSeiKenmei.Text)
+        Assert.Equal("古い請求", frm.ucSeikyu.txtHinNm_1.Text)
+        Assert.Equal(500D, frm.ucSeikyu.txtKin_1.Value)
+        Assert.True(frm.rdoPaper_Hagaki.Checked)
+
+        frm.ucSeikyu.txtSeiKenmei.Text = "書きかけ"
+        Dim message As String = Nothing
+        TestEnv.WhenModal(Sub(f)
+                              message = TestEnv.MessageText(f)
+                              f.DialogResult = DialogResult.No
+                          End Sub)
+        frm.TreeView1.SelectedNode = FindNode(frm, "さくら工業").Nodes(0)
+        Assert.Equal(KantanSeikyusho.Common.MsgText.Default.InputDestQuest, message)
+        Assert.Equal(2, frm.SeikyuHedRow.BunshoCd)
+        Assert.Equal("書きかけ", frm.ucSeikyu.txtSeiKenmei.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SaveNumbersCopyAndDelete()
+        Seed()
+        Dim frm As FrmMain = Start()
+        Dim message As String = Nothing
+        TestEnv.WhenModal(Sub(f)
+                              message = TestEnv.MessageText(f)
+                              f.DialogResult = DialogResult.OK
+                          End Sub)
+        frm.cmdSave.PerformClick()
+        Assert.Equal(String.Format(KantanSeikyusho.Common.MsgText.Default.InpErr_NoSelect, "得意先情報"), message)
+        Assert.Equal(-1, frm.SeikyuHedRow.BunshoCd)
+
+        frm.TreeView1.SelectedNode = FindNode(frm, "あおば商事").Nodes(0)
+        Dim uc As UcSeikyu = frm.ucSeikyu
+        uc.txtSeiKenmei.Text = "部品"
+        uc.txtHinNm_1.Text = "ねじ"
+        Type(uc.txtSuu_1, "10")
+        Type(uc.txtTanka_1, "25")
+        frm.cmdSave.PerformClick()
+        Assert.Equal(3, frm.SeikyuHedRow.BunshoCd)
+        Assert.Equal(1, frm.SeikyuHedRow.BunshoKbn)
+        Assert.Equal(250D, frm.Data.SeikyuBody.FindByBunshoKbnBunshoCdGyoNo(1, 3, 1).MeiKin)
+        Assert.NotNull(FindNode(frm, "部品"))
+        Assert.True(frm.cmdCopy.Enabled)
+
+        frm.cmdCopy.PerformClick()
+        Assert.Equal(-1, frm.SeikyuHedRow.BunshoCd)
+        frm.cmdSave.PerformClick()
+        Assert.Equal(4, frm.SeikyuHedRow.BunshoCd)
+        Assert.Equal("部品", frm.SeikyuHedRow.Kenmei)
+        Assert.Equal("ねじ", frm.Data.SeikyuBody.FindByBunshoKbnBunshoCdGyoNo(1, 4, 1).HinNm)
+        Assert.Equal(250D, frm.SeikyuHedRow.ZeiNukiKin)
+
+        TestEnv.WhenModal(Sub(f) f.DialogResult = DialogResult.Yes)
+        frm.cmdDelete.PerformClick()
+        Assert.Null(frm.Data.SeikyuHed.FindByBunshoKbnBunshoCd(1, 4))
+        Assert.Null(frm.Data.SeikyuBody.FindByBunshoKbnBunshoCdGyoNo(1, 4, 1))
+        Assert.NotNull(frm.Data.SeikyuHed.FindByBunshoKbnBunshoCd(1, 3))
+    End Sub
+
+    <Fact>
+    Public Sub DeletingCustomerRemovesItsInvoices()
+        Seed()
+        Dim frm As FrmMain = Start()
+        frm.TreeView1.SelectedNode = FindNode(frm, "あおば商事")
+        TestEnv.WhenModal(Sub(f) f.DialogResult = DialogResult.Yes)
+        frm.TreeView1.SelectedNode.ContextMenuStrip.Items(1).PerformClick()
+        Application.DoEvents()
+        Assert.Null(frm.Data.Tok.FindByTokCd(1))
+        Assert.Null(frm.Data.SeikyuHed.FindByBunshoKbnBunshoCd(1, 1))
+        Assert.Equal(0, frm.Data.SeikyuBody.Select("BunshoCd = 1").Length)
+        Assert.Null(FindNode(frm, "あおば商事"))
+    End Sub
+
+End Class
