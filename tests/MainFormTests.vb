@@ -23,6 +23,8 @@ Public Class MainFormTests
         Setting.Instance.ZeiChangeDate = #10/1/2019#
         Setting.Instance.OldZeiritsu = 8D
         Setting.Instance.NewZeiritsu = 10D
+        Setting.Instance.DecPlacesSuu = 1
+        Setting.Instance.DecPlacesTanka = 2
         Setting.Save()
         Dim ds As New DsData
         For cd As Integer = 1 To 2
@@ -138,6 +140,27 @@ Public Class MainFormTests
         Assert.Equal("毎度ありがとうございます。" & vbCrLf & "下記の通り", frm.ucSeikyu.lblAnnai.Text)
         Setting.Load()
         Assert.Equal("毎度ありがとうございます。" & vbCrLf & "下記の通り", Setting.Instance.SeikyuAnnaiStr)
+
+        ' The first company and customer, entered from the invoice, and the first number.
+        TestEnv.WhenModal(Sub(f)
+                              Dim dlg As FrmJishaListDialog = DirectCast(f, FrmJishaListDialog)
+                              dlg.txtJishaNm1.Text = "本店"
+                              dlg.cmdEntry.PerformClick()
+                              dlg.cmdClose.PerformClick()
+                          End Sub)
+        frm.cmdJisha.PerformClick()
+        TestEnv.WhenModal(Sub(f)
+                              Dim dlg As FrmTokDialog = DirectCast(f, FrmTokDialog)
+                              dlg.txtTokNm1.Text = "初めての客"
+                              dlg.cmdOk.PerformClick()
+                          End Sub)
+        TestEnv.Click(frm.ucSeikyu.lblTokNm1)
+        Assert.Equal("初めての客", frm.TokRow.TokNm1)
+        Assert.Equal("本店", frm.JishaRow.JishaNm1)
+        Assert.NotNull(FindNode(frm, "初めての客"))
+        frm.ucSeikyu.txtHinNm_1.Text = "作業"
+        frm.cmdSave.PerformClick()
+        Assert.Equal(1, frm.SeikyuHedRow.BunshoCd)
     End Sub
 
     <Fact>
@@ -267,6 +290,167 @@ Public Class MainFormTests
         Assert.Null(frm.Data.SeikyuHed.FindByBunshoKbnBunshoCd(1, 1))
         Assert.Equal(0, frm.Data.SeikyuBody.Select("BunshoCd = 1").Length)
         Assert.Null(FindNode(frm, "あおば商事"))
+    End Sub
+
+    Private Shared Sub TypeLine(uc As UcSeikyu, row As Integer, suu As String, tanka As String)
+        Type(uc.pnlBody.Controls("txtSuu_" & row), suu)
+        Type(uc.pnlBody.Controls("txtTanka_" & row), tanka)
+    End Sub
+
+    <Fact>
+    Public Sub TotalsByTaxKindAndRateByDate()
+        Seed()
+        Dim frm As FrmMain = Start()
+        frm.TreeView1.SelectedNode = FindNode(frm, "あおば商事").Nodes(0)
+        Dim uc As UcSeikyu = frm.ucSeikyu
+        TypeLine(uc, 1, "3", "333")
+        TypeLine(uc, 2, "1.5", "333.33")
+        Assert.Equal(499D, uc.txtKin_2.Value)
+        Assert.Equal(1498D, uc.txtShokei.Value)
+        Assert.Equal(149D, uc.txtZei.Value)
+        Assert.Equal("\1,647-", uc.lblGokei.Text)
+        frm.cmdSave.PerformClick()
+        Assert.Equal(1498D, frm.SeikyuHedRow.ZeiNukiKin)
+        Assert.Equal(149D, frm.SeikyuHedRow.ZeiKin)
+
+        uc.dtpSeikyuDate.Value = #9/30/2019#
+        Assert.Equal("消費税（8%）", uc.txtZei_m.Text)
+        Assert.Equal(119D, uc.txtZei.Value)
+        Assert.Equal(1617D, uc.txtGokei.Value)
+
+        Type(uc.txtZei, "")
+        Assert.Equal("消費税（内）", uc.txtZei_m.Text)
+        Assert.Equal(1498D, uc.txtGokei.Value)
+        frm.cmdSave.PerformClick()
+        Assert.Equal(ZeiKbn.Uchi.Cd, frm.SeikyuHedRow.ZeiKbn)
+        Assert.Equal(1388D, frm.SeikyuHedRow.ZeiNukiKin)
+        Assert.Equal(110D, frm.SeikyuHedRow.ZeiKin)
+
+        Type(uc.txtZei, "0")
+        Assert.Equal("消費税（非）", uc.txtZei_m.Text)
+        Assert.Equal(1498D, uc.txtGokei.Value)
+        frm.cmdSave.PerformClick()
+        Assert.Equal(ZeiKbn.Nashi.Cd, frm.SeikyuHedRow.ZeiKbn)
+        Assert.Equal(0D, frm.SeikyuHedRow.ZeiKin)
+    End Sub
+
+    <Fact>
+    Public Sub LineAmountsFollowCustomerRounding()
+        Seed()
+        Dim frm As FrmMain = Start()
+        frm.TreeView1.SelectedNode = FindNode(frm, "あおば商事").Nodes(0)
+        Dim uc As UcSeikyu = frm.ucSeikyu
+        TypeLine(uc, 1, "1.1", "100.01")
+        TypeLine(uc, 2, "1.5", "333.33")
+        Assert.Equal("110,499", uc.txtKin_1.Text.Replace(",", "") & "," & uc.txtKin_2.Text)
+        For Each kind As MarumeKbn In {MarumeKbn.Kiriage, MarumeKbn.Shishagonyu}
+            TestEnv.WhenModal(Sub(f)
+                                  Dim dlg As FrmTokDialog = DirectCast(f, FrmTokDialog)
+                                  dlg.cboKinMarumeKbn.SelectedItem = kind
+                                  dlg.cmdOk.PerformClick()
+                              End Sub)
+            TestEnv.Click(uc.lblTokNm1)
+        Next
+        Assert.Equal(MarumeKbn.Shishagonyu.Cd, frm.TokRow.KinMarumeKbn)
+        Assert.Equal(110D, uc.txtKin_1.Value)
+        Assert.Equal(500D, uc.txtKin_2.Value)
+    End Sub
+
+    <Fact>
+    Public Sub RowMenuArrowKeysAndNoticeDialog()
+        Seed()
+        Dim frm As FrmMain = Start()
+        frm.TreeView1.SelectedNode = FindNode(frm, "保守")
+        Dim uc As UcSeikyu = frm.ucSeikyu
+        Dim menu As ContextMenuStrip = uc.lblRow_1.ContextMenuStrip
+        TestEnv.RightClick(uc.lblRow_1)
+        menu.Items(1).PerformClick()
+        Assert.Equal("", uc.txtHinNm_1.Text)
+        Assert.Equal("保守", uc.pnlBody.Controls("txtHinNm_2").Text)
+        Assert.Equal("3,000", uc.pnlBody.Controls("txtKin_2").Text)
+
+        uc.txtHinNm_1.Focus()
+        TestEnv.Press(uc.txtHinNm_1, Keys.Down)
+        Assert.Equal("txtHinNm_2", uc.ActiveControl.Name)
+        TestEnv.Press(uc.ActiveControl, Keys.Up)
+        TestEnv.Press(uc.ActiveControl, Keys.Up)
+        Assert.Equal("txtHinNm_18", uc.ActiveControl.Name)
+
+        TestEnv.RightClick(uc.pnlBody.Controls("lblRow_2"))
+        TestEnv.WhenModal(Sub(f) f.DialogResult = DialogResult.Yes)
+        menu.Items(2).PerformClick()
+        Application.DoEvents()
+        Assert.Equal("", uc.pnlBody.Controls("txtHinNm_2").Text)
+        Assert.True(CType(uc.pnlBody.Controls("txtKin_2"), KantanSeikyusho.CsControl.CsNumericTextBox).ValueIsNull)
+
+        TestEnv.WhenModal(Sub(f)
+                              Dim dlg As FrmSeikyuAnnaiDialog = DirectCast(f, FrmSeikyuAnnaiDialog)
+                              dlg.txtAnnai.Text = "今月もよろしくお願いします。"
+                              dlg.cmdOk.PerformClick()
+                          End Sub)
+        TestEnv.Click(uc.lblAnnai)
+        Assert.Equal("今月もよろしくお願いします。", uc.lblAnnai.Text)
+        frm.cmdSave.PerformClick()
+        Assert.Equal("今月もよろしくお願いします。", frm.SeikyuHedRow.AnnaiStr)
+        Assert.Empty(frm.SeikyuHedRow.GetSeikyuBodyRows())
+    End Sub
+
+    <Fact>
+    Public Sub PaperTypeSwitchesTabsAndCoverLetterIsSaved()
+        Seed()
+        Dim frm As FrmMain = Start()
+        frm.dtpFrom.Value = #1/1/2020#
+        frm.TreeView1.SelectedNode = FindNode(frm, "古い請求")
+        Assert.True(frm.rdoPaper_Hagaki.Checked)
+        Assert.True(frm.tpgAtenaHagaki.Visible)
+        Assert.False(frm.tpgOkurijo.Visible)
+        frm.rdoPaper_Fusho.Checked = True
+        Assert.False(frm.tpgAtenaHagaki.Visible)
+        Assert.True(frm.tpgOkurijo.Visible)
+        Assert.True(frm.tpgAtenaFusho.Visible)
+
+        frm.TabControl1.SelectedTab = frm.tpgOkurijo
+        frm.ucOkurijo.txtOkurijoTitleStr.Text = "ご請求書送付の件"
+        frm.ucOkurijo.txtOkurijoMemoStr.Text = "二枚目は控えです。"
+        frm.cmdSave.PerformClick()
+        frm.TreeView1.SelectedNode = FindNode(frm, "保守")
+        Assert.Equal("", frm.ucOkurijo.txtOkurijoMemoStr.Text)
+        frm.TreeView1.SelectedNode = FindNode(frm, "古い請求")
+        Assert.Equal("ご請求書送付の件", frm.ucOkurijo.txtOkurijoTitleStr.Text)
+        Assert.Equal("二枚目は控えです。", frm.ucOkurijo.txtOkurijoMemoStr.Text)
+        Assert.Equal("ご請求書送付の件", frm.SeikyuHedRow.OkurijoTitleStr)
+    End Sub
+
+    <Fact>
+    Public Sub CompaniesListedAndChosenForInvoice()
+        Seed()
+        Dim frm As FrmMain = Start()
+        frm.TreeView1.SelectedNode = FindNode(frm, "保守")
+        TestEnv.WhenModal(Sub(f)
+                              Dim dlg As FrmJishaListDialog = DirectCast(f, FrmJishaListDialog)
+                              dlg.grdList.CurrentCell = dlg.grdList.Rows(1).Cells(1)
+                              dlg.cmdSelect.PerformClick()
+                          End Sub)
+        TestEnv.Click(frm.ucSeikyu.lblJishaNm1)
+        Assert.Equal(2, frm.SeikyuHedRow.JishaCd)
+        Assert.Equal("支店", frm.ucSeikyu.lblJishaNm1.Text)
+
+        TestEnv.WhenModal(Sub(f)
+                              Dim dlg As FrmJishaListDialog = DirectCast(f, FrmJishaListDialog)
+                              Assert.False(dlg.cmdSelect.Visible)
+                              dlg.cmdNew.PerformClick()
+                              dlg.txtJishaNm1.Text = "新会社"
+                              dlg.chkDefaultFlg.Checked = True
+                              dlg.cmdEntry.PerformClick()
+                              dlg.cmdClose.PerformClick()
+                          End Sub)
+        frm.cmdJisha.PerformClick()
+        Assert.Equal(3, frm.Data.Jisha.FindDefaultJishaCd())
+        Assert.False(frm.Data.Jisha.FindByJishaCd(1).DefaultFlg)
+        TestEnv.WhenModal(Sub(f) f.DialogResult = DialogResult.Yes)
+        frm.cmdAdd.PerformClick()
+        Assert.Equal(3, frm.SeikyuHedRow.JishaCd)
+        Assert.Equal("新会社", frm.ucSeikyu.lblJishaNm1.Text)
     End Sub
 
 End Class

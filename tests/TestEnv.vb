@@ -58,6 +58,13 @@ Public Module TestEnv
         Application.DoEvents()
     End Sub
 
+    ''' <summary>A right click on a control: the context-menu message that opens its menu.</summary>
+    Public Sub RightClick(ctrl As Control)
+        Dim m As Message = Message.Create(ctrl.Handle, &H7B, ctrl.Handle, IntPtr.Zero)
+        GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctrl, New Object() {m})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>A key pressed in a control.</summary>
     Public Sub Press(ctrl As Control, key As Keys)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctrl, New Object() {New KeyEventArgs(key)})
