@@ -1027,11 +1027,13 @@ Public Class FrmMain
         Dim row As DsData.SeikyuHedRow
         ' Body rows are deleted before the header. Deleting an Added header removes it outright.
         row = _dsData.SeikyuHed.FindByBunshoKbnBunshoCd(-1, -1)
+        ' Lines that printing wrote under (-1, -1) stay there when a save renumbers the header or
+        ' the header is rejected, so they are found by their key rather than through the header.
+        Dim iitem As DataRow
+        For Each iitem In _dsData.SeikyuBody.Select("BunshoKbn = -1 AND BunshoCd = -1")
+            iitem.Delete()
+        Next
         If Not row Is Nothing Then
-            Dim iitem As DataRow
-            For Each iitem In row.GetSeikyuBodyRows
-                iitem.Delete()
-            Next
             row.Delete()
         End If
     End Sub

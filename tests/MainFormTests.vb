@@ -12,6 +12,7 @@ Public Class MainFormTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        TestEnv.StopAnswers()
         If _frm IsNot Nothing AndAlso Not _frm.IsDisposed Then
             _frm.Dispose()
         End If
@@ -451,6 +452,32 @@ Public Class MainFormTests
         frm.cmdAdd.PerformClick()
         Assert.Equal(3, frm.SeikyuHedRow.JishaCd)
         Assert.Equal("新会社", frm.ucSeikyu.lblJishaNm1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PrintedThenSavedInvoiceLeavesNoLinesBehind()
+        Seed()
+        Dim frm As FrmMain = Start()
+        frm.TreeView1.SelectedNode = FindNode(frm, "あおば商事").Nodes(0)
+        frm.ucSeikyu.txtHinNm_1.Text = "印刷してから保存"
+        TestEnv.WhenModal(Sub(f) f.DialogResult = DialogResult.Cancel)
+        frm.cmdPrint.PerformClick()
+        frm.cmdSave.PerformClick()
+        Assert.Equal("印刷してから保存", frm.Data.SeikyuBody.FindByBunshoKbnBunshoCdGyoNo(1, 3, 1).HinNm)
+        frm.cmdAdd.PerformClick()
+        Assert.Equal("", frm.ucSeikyu.txtHinNm_1.Text)
+        Assert.Empty(frm.Data.SeikyuBody.Select("BunshoCd = -1"))
+
+        ' Printed, then left unsaved for another invoice.
+        frm.ucSeikyu.txtHinNm_1.Text = "印刷だけ"
+        TestEnv.WhenModal(Sub(f) f.DialogResult = DialogResult.Cancel)
+        frm.cmdPrint.PerformClick()
+        TestEnv.WhenModal(Sub(f) f.DialogResult = DialogResult.Yes)
+        frm.TreeView1.SelectedNode = FindNode(frm, "保守")
+        Assert.Equal("保守", frm.ucSeikyu.txtHinNm_1.Text)
+        frm.cmdAdd.PerformClick()
+        Assert.Equal("", frm.ucSeikyu.txtHinNm_1.Text)
+        Assert.Empty(frm.Data.SeikyuBody.Select("BunshoCd = -1"))
     End Sub
 
 End Class

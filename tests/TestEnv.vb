@@ -6,6 +6,16 @@ Imports System.Reflection
 ''' </summary>
 Public Module TestEnv
 
+    Private ReadOnly Pending As New List(Of Timer)
+
+    ''' <summary>Drops the answers a test prepared and did not use.</summary>
+    Public Sub StopAnswers()
+        For Each timer As Timer In Pending
+            timer.Dispose()
+        Next
+        Pending.Clear()
+    End Sub
+
     Public Sub Prepare()
         Dim field As FieldInfo = GetType(KantanSeikyusho.Common.ColorPattern.ColorPatternList).GetField("PATH", BindingFlags.NonPublic Or BindingFlags.Static)
         field.SetValue(Nothing, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ColorPatternList.xml"))
@@ -23,6 +33,7 @@ Public Module TestEnv
     ''' <summary>Runs the action on the next modal form (a dialog or a message box) once it shows.</summary>
     Public Function WhenModal(action As Action(Of Form)) As Timer
         Dim timer As New Timer With {.Interval = 50}
+        Pending.Add(timer)
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
                                        If f.Modal AndAlso f.Visible Then
