@@ -183,8 +183,13 @@ Public Class FrmMain
 
     Private Sub lnkAnnai_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lnkAnnai.Click
         Cursor.Current = Cursors.WaitCursor
-        ' The Tag must be set before this runs. A Nothing Tag throws here.
-        System.Diagnostics.Process.Start(lnkAnnai.Tag.ToString)
+        ' The Tag must be set before this runs. A Nothing Tag throws here. Mono's shell execute
+        ' can't open an address, so on Unix it is handed to xdg-open.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", lnkAnnai.Tag.ToString)
+        Else
+            System.Diagnostics.Process.Start(lnkAnnai.Tag.ToString)
+        End If
     End Sub
 
     Private Sub picCM_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picCM.Click
