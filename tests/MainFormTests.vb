@@ -480,4 +480,36 @@ Public Class MainFormTests
         Assert.Empty(frm.Data.SeikyuBody.Select("BunshoCd = -1"))
     End Sub
 
+    <Fact>
+    Public Sub CustomerPickedFromListAndEdited()
+        Seed()
+        Dim frm As FrmMain = Start()
+        TestEnv.WhenModal(Sub(f)
+                              Dim dlg As FrmTokDialog = DirectCast(f, FrmTokDialog)
+                              TestEnv.WhenModal(Sub(l)
+                                                    Dim list As FrmTokListDialog = DirectCast(l, FrmTokListDialog)
+                                                    list.rdoTokKana_Sa.Checked = True
+                                                    Assert.Equal(1, list.grdList.Rows.Count)
+                                                    list.grdList.CurrentCell = list.grdList.Rows(0).Cells(0)
+                                                    list.cmdSelect.PerformClick()
+                                                End Sub)
+                              dlg.cmdTokList.PerformClick()
+                          End Sub)
+        TestEnv.Click(frm.ucSeikyu.lblTokNm1)
+        Assert.Equal(2, frm.SeikyuHedRow.TokCd)
+        Assert.Equal("さくら工業", frm.ucSeikyu.lblTokNm1.Text)
+
+        frm.TreeView1.SelectedNode = FindNode(frm, "あおば商事")
+        TestEnv.WhenModal(Sub(f)
+                              Dim dlg As FrmTokDialog = DirectCast(f, FrmTokDialog)
+                              Assert.Equal("あおば商事", dlg.txtTokNm1.Text)
+                              dlg.txtTokNm2.Text = "経理部"
+                              dlg.cmdOk.PerformClick()
+                          End Sub)
+        frm.TreeView1.SelectedNode.ContextMenuStrip.Items(0).PerformClick()
+        Application.DoEvents()
+        Assert.Equal("経理部", frm.Data.Tok.FindByTokCd(1).TokNm2)
+        Assert.NotNull(FindNode(frm, "あおば商事 経理部"))
+    End Sub
+
 End Class

@@ -30,12 +30,12 @@ Public Module TestEnv
         If withSetting Then KantanSeikyusho.Setting.Save()
     End Sub
 
-    ''' <summary>Runs the action on the next modal form (a dialog or a message box) once it shows.</summary>
+    ''' <summary>Runs the action on the next modal form (a dialog or a message box, the newest first) once it shows.</summary>
     Public Function WhenModal(action As Action(Of Form)) As Timer
         Dim timer As New Timer With {.Interval = 50}
         Pending.Add(timer)
         AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse()
                                        If f.Modal AndAlso f.Visible Then
                                            timer.Stop()
                                            timer.Dispose()
