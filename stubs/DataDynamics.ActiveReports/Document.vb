@@ -168,9 +168,10 @@ Namespace DataDynamics.ActiveReports.Document
                 AddHandler pd.PrintPage,
                     Sub(sender, e)
                         ' Points: Mono lays text out right in this unit (not in Display) when fonts are in World units; hard margins are in 1/100 inch.
+                        ' Drawn in 1/720 inch, as Mono rounds glyph advances to whole units (snug boxes wrapped); set, not added, as Mono keeps it between pages.
                         e.Graphics.PageUnit = GraphicsUnit.Point
-                        e.Graphics.TranslateTransform(-e.PageSettings.HardMarginX * 0.72F, -e.PageSettings.HardMarginY * 0.72F)
-                        Pages(index).Draw(e.Graphics, 72)
+                        e.Graphics.Transform = New Matrix(0.1F, 0, 0, 0.1F, -e.PageSettings.HardMarginX * 0.72F, -e.PageSettings.HardMarginY * 0.72F)
+                        Pages(index).Draw(e.Graphics, 720)
                         index += 1
                         e.HasMorePages = index < Pages.Count
                     End Sub

@@ -1,0 +1,151 @@
+Imports DataDynamics.ActiveReports.Document
+Imports KantanSeikyusho
+Imports KantanSeikyusho.Report
+
+''' <summary>
+''' Print and preview as the 印刷 button reaches them: ReportManager opens FrmPrintDialog, whose
+''' buttons raise the output handlers. Printing needs the PDF printer of stubs/printer/setup.sh.
+''' </summary>
+Public Class PrintTests
+
+    ''' <summary>Where cups-pdf puts this user's PDFs.</summary>
+    Private Shared ReadOnly PDF_DIR As String = Path.Combine("/var/spool/cups-pdf", Environment.UserName)
+
+    Private ReadOnly _hed As DsData.SeikyuHedRow
+
+    Public Sub New()
+        TestEnv.Prepare()
+        Setting.Load()
+        File.Delete(String.Format(FrmPrintDialog.XMLPATH, "Hagaki"))
+        File.Delete(String.Format(FrmPrintDialog.XMLPATH, ""))
+        Dim ds As New DsData
+        Dim tok As DsData.TokRow = ds.Tok.NewTokRow()
+        tok.TokCd = 1
+        tok.TokNm1 = "山田商店"
+        tok.TokKeisho = "御中"
+        tok.TokYubinNo = "263-0023"
+        tok.TokAddr1 = "千葉市稲毛区緑町"
+        tok.TokAddr2 = "3丁目30-8　郵便ビル403号"
+        ds.Tok.AddTokRow(tok)
+        Dim jisha As DsData.JishaRow = ds.Jisha.NewJishaRow()
+        jisha.JishaCd = 1
+        jisha.JishaNm1 = "株式会社かんたん"
+        ds.Jisha.AddJishaRow(jisha)
+        _hed = ds.SeikyuHed.NewSeikyuHedRow()
+        _hed.BunshoKbn = 1
+        _hed.BunshoCd = 1
+        _hed.BunshoDate = #3/31/2014#
+        _hed.TokCd = 1
+        _hed.JishaCd = 1
+        _hed.OkurijoTitleStr = "請求書送付のご案内"
+        _hed.ZeiKbn = 2
+        _hed.ZeiNukiKin = 10000D
+        _hed.ZeiKin = 800D
+        ds.SeikyuHed.AddSeikyuHedRow(_hed)
+    End Sub
+
+    ''' <summary>
+    ''' Calls ReportManager's method as the 印刷 button does and, in its dialog, lets setUp choose
+    ''' and clicks the button; a preview is read and closed. Returns the previewed pages.
+    ''' </summary>
+    Private Function Output(method As String, button As String, Optional setUp As Action(Of FrmPrintDialog) = Nothing) As List(Of Page)
+        Dim pages As List(Of Page) = Nothing
+        Dim thrown As Exception = Nothing
+        Dim watch As Timer = Nothing
+        TestEnv.WhenModal(Sub(f)
+                              Dim dlg As FrmPrintDialog = DirectCast(f, FrmPrintDialog)
+                              Try
+                                  If setUp IsNot Nothing Then setUp(dlg)
+                                  If button = "cmdPreview" Then watch = WhenPreview(Sub(p)
+                                                                                        pages = p.Viewer1.Document.Pages.ToList()
+                                                                                        p.Close()
+                                                                                    End Sub)
+                                  DirectCast(dlg.Controls.Find(button, True)(0), Button).PerformClick()
+                              Catch ex As Exception
+                                  thrown = ex
+                              Finally
+                                  If watch IsNot Nothing Then watch.Dispose()
+                                  If dlg.DialogResult = DialogResult.None Then dlg.cmdExit.PerformClick()
+                              End Try
+                          End Sub)
+        CallByName(New ReportManager(), method, CallType.Method, _hed)
+        If thrown IsNot Nothing Then Throw thrown
+        Return pages
+    End Function
+
+    ''' <summary>Runs the action on the preview window once it shows (over the modal print dialog).</summary>
+    Private Shared Function WhenPreview(action As Action(Of FrmPreview)) As Timer
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim frm As FrmPreview = Application.OpenForms.OfType(Of FrmPreview)().FirstOrDefault(Function(p) p.Visible)
+                                   If frm Is Nothing Then Return
+                                   timer.Dispose()
+                                   action(frm)
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    Private Shared Function PageText(page As Page, name As String) As String
+        Return Assert.Single(page.Items, Function(i) i.Name = name).Text
+    End Function
+
+    ''' <summary>
+    ''' Each output previews its pages (the postcard's default is both sides, address first),
+    ''' refuses file output and prints a PDF of as many pages. pages: "control=text" per page.
+    ''' </summary>
+    <Theory>
+    <InlineData("PrintHgSeikyusho", "barBarcode=26300233-30-8-403|txtSeikin=¥10,800-")>
+    <InlineData("PrintFsAtena", "txtTokYubinNo=〒263-0023")>
+    <InlineData("PrintFsSeikyusho", "txtSeikin=¥10,800-")>
+    <InlineData("PrintFsOkurijo", "txtTitle=請求書送付のご案内")>
+    Public Sub OutputPreviewsRefusesFileAndPrints(method As String, pages As String)
+        Dim expected() As String = pages.Split("|"c)
+        Dim previewed As List(Of Page) = Output(method, "cmdPreview")
+        Assert.Equal(expected.Length, previewed.Count)
+        For i As Integer = 0 To expected.Length - 1
+            Dim kv() As String = expected(i).Split("="c)
+            Assert.Equal(kv(1), PageText(previewed(i), kv(0)))
+        Next
+
+        Dim ex As NotSupportedException = Assert.Throws(Of NotSupportedException)(Function() Output(method, "cmdFile", Sub(dlg) dlg.ShowFileButton = True))
+        Assert.Equal("ファイル出力はサポートしていません。", ex.Message)
+
+        If Not Printing.PrinterSettings.InstalledPrinters.Cast(Of String)().Contains("PDF") Then Return
+        Dim before() As String = If(Directory.Exists(PDF_DIR), Directory.GetFiles(PDF_DIR), New String() {})
+        Output(method, "cmdPrn")
+        Dim pdf As String = Nothing
+        TestEnv.WaitFor(Function()
+                            pdf = Directory.GetFiles(PDF_DIR).Except(before).FirstOrDefault()
+                            Return pdf IsNot Nothing
+                        End Function)
+        ' pdftotext ends each page with a form feed; every page carries the customer's name.
+        Dim info As New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}
+        Dim printed() As String = Nothing
+        TestEnv.WaitFor(Function()
+                            Using p As Process = Process.Start(info)
+                                printed = p.StandardOutput.ReadToEnd().Split(ControlChars.FormFeed)
+                                p.WaitForExit()
+                                Return p.ExitCode = 0
+                            End Using
+                        End Function)
+        Assert.Equal(expected.Length, printed.Length - 1)
+        Assert.All(printed.Take(expected.Length), Sub(text) Assert.Contains("山田商店", text))
+    End Sub
+
+    ''' <summary>The postcard's side and offsets are saved to PrinterHagaki.xml and come back on the next open.</summary>
+    <Fact>
+    Public Sub PostcardChoicesKeptForNextOpen()
+        Dim previewed As List(Of Page) = Output("PrintHgSeikyusho", "cmdPreview", Sub(dlg)
+                                                                                       dlg.rdoPrnKind_Naiyo.Checked = True
+                                                                                       dlg.nudMarginLeft.Value = 3
+                                                                                       dlg.nudMarginTop.Value = -2
+                                                                                   End Sub)
+        Assert.Equal("¥10,800-", PageText(Assert.Single(previewed), "txtSeikin"))
+
+        Dim restored As String = Nothing
+        Output("PrintHgSeikyusho", "cmdExit", Sub(dlg) restored = String.Join(",", dlg.rdoPrnKind_Naiyo.Checked, dlg.nudMarginLeft.Value, dlg.nudMarginTop.Value))
+        Assert.Equal("True,3,-2", restored)
+    End Sub
+
+End Class
