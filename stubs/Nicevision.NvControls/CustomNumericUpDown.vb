@@ -5,6 +5,9 @@ Public Class CustomNumericUpDown
 
     Public Property IsEnterToNextControl() As Boolean Implements CustomInterface.IEnterToNextControl.IsEnterToNextControl
 
+    ''' <summary>Kept only: Mono draws no text in a right-aligned up-down box, so it stays left-aligned.</summary>
+    Public Shadows Property TextAlign() As HorizontalAlignment
+
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
         EnterKey.OnKeyDown(Me, IsEnterToNextControl, e)
         MyBase.OnKeyDown(e)
