@@ -145,35 +145,10 @@ Partial Public Class RptFsSeikyusho
     End Sub
 
     ''' <summary>
-    ''' 見出し部の項目（FetchData で設定しないもの）を請求ヘッダー・得意先・自社から設定する
+    ''' 見出し部の項目（FetchData で設定しないもの）を設定する
     ''' </summary>
     Private Sub RptFsSeikyusho_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
-        With _SeiHedRow
-            Me.Fields("SeikyuDate").Value = .BunshoDate
-            Me.Fields("SeikyushoAnnaiStr").Value = .AnnaiStr
-            If Not String.IsNullOrEmpty(.Kenmei) Then Me.Fields("SeiTitle").Value = "件名　" & .Kenmei
-            Me.Fields("Seikin").Value = If(.ZeiKbn = Constant.ZeiKbn.Nashi.Cd, .ZeiNukiKin, .ZeiNukiKin + .ZeiKin)
-            Dim rowTok As DsData.TokRow = .GetTokRow()
-            If rowTok IsNot Nothing Then
-                Me.Fields("TokNm").Value = Report.ReportTool.StringConnectCrLf(rowTok.TokNm1, rowTok.TokNm2) _
-                    & " " & If(String.IsNullOrEmpty(rowTok.TokKeisho), "様", rowTok.TokKeisho)
-            End If
-            Dim rowJisha As DsData.JishaRow = .GetJishaRow()
-            If rowJisha IsNot Nothing Then
-                Dim JishaNm1 As String = rowJisha.JishaNm1
-                Dim JishaNm2 As String = rowJisha.JishaNm2
-                Report.ReportTool.SpacePadding(JishaNm1, JishaNm2)
-                Me.Fields("JishaNm").Value = Report.ReportTool.StringConnectCrLf(JishaNm1, JishaNm2)
-                If Not String.IsNullOrEmpty(rowJisha.JishaYubinNo) Then Me.Fields("JishaYubinNo").Value = "〒" & rowJisha.JishaYubinNo
-                Dim JishaAddr1 As String = rowJisha.JishaAddr1
-                Dim JishaAddr2 As String = rowJisha.JishaAddr2
-                Report.ReportTool.SpacePadding(JishaAddr1, JishaAddr2)
-                Me.Fields("sJishaAddr").Value = Report.ReportTool.StringConnectCrLf(JishaAddr1, JishaAddr2)
-                If Not String.IsNullOrEmpty(rowJisha.JishaTel) Then Me.Fields("JishaTel").Value = "TEL " & rowJisha.JishaTel
-                If Not String.IsNullOrEmpty(rowJisha.JishaFax) Then Me.Fields("JishaFax").Value = "FAX " & rowJisha.JishaFax
-                Me.Fields("FurikomiStr").Value = rowJisha.FurikomiStr
-            End If
-        End With
+        Report.ReportTool.SetSeikyushoHeader(Me.Fields, _SeiHedRow)
     End Sub
 
 #End Region

@@ -28,6 +28,38 @@ Namespace Report
         End Sub
 
         ''' <summary>
+        ''' 請求書の見出し部の項目（FetchData で設定しないもの）を請求ヘッダー・得意先・自社から設定する
+        ''' </summary>
+        Public Shared Sub SetSeikyushoHeader(ByVal fields As DataDynamics.ActiveReports.FieldCollection, ByVal rowSeiHed As DsData.SeikyuHedRow)
+            With rowSeiHed
+                fields("SeikyuDate").Value = .BunshoDate
+                fields("SeikyushoAnnaiStr").Value = .AnnaiStr
+                If Not String.IsNullOrEmpty(.Kenmei) Then fields("SeiTitle").Value = "件名　" & .Kenmei
+                fields("Seikin").Value = If(.ZeiKbn = Common.Constant.ZeiKbn.Nashi.Cd, .ZeiNukiKin, .ZeiNukiKin + .ZeiKin)
+                Dim rowTok As DsData.TokRow = .GetTokRow()
+                If rowTok IsNot Nothing Then
+                    fields("TokNm").Value = StringConnectCrLf(rowTok.TokNm1, rowTok.TokNm2) _
+                        & " " & If(String.IsNullOrEmpty(rowTok.TokKeisho), "様", rowTok.TokKeisho)
+                End If
+                Dim rowJisha As DsData.JishaRow = .GetJishaRow()
+                If rowJisha IsNot Nothing Then
+                    Dim JishaNm1 As String = rowJisha.JishaNm1
+                    Dim JishaNm2 As String = rowJisha.JishaNm2
+                    SpacePadding(JishaNm1, JishaNm2)
+                    fields("JishaNm").Value = StringConnectCrLf(JishaNm1, JishaNm2)
+                    If Not String.IsNullOrEmpty(rowJisha.JishaYubinNo) Then fields("JishaYubinNo").Value = "〒" & rowJisha.JishaYubinNo
+                    Dim JishaAddr1 As String = rowJisha.JishaAddr1
+                    Dim JishaAddr2 As String = rowJisha.JishaAddr2
+                    SpacePadding(JishaAddr1, JishaAddr2)
+                    fields("sJishaAddr").Value = StringConnectCrLf(JishaAddr1, JishaAddr2)
+                    If Not String.IsNullOrEmpty(rowJisha.JishaTel) Then fields("JishaTel").Value = "TEL " & rowJisha.JishaTel
+                    If Not String.IsNullOrEmpty(rowJisha.JishaFax) Then fields("JishaFax").Value = "FAX " & rowJisha.JishaFax
+                    fields("FurikomiStr").Value = rowJisha.FurikomiStr
+                End If
+            End With
+        End Sub
+
+        ''' <summary>
         ''' 日本郵便のカスタマバーコード
         ''' </summary>
         Public Class PostBarcode
