@@ -56,7 +56,7 @@ Public Class PrintTests
                               Dim dlg As FrmPrintDialog = DirectCast(f, FrmPrintDialog)
                               Try
                                   If setUp IsNot Nothing Then setUp(dlg)
-                                  If button = "cmdPreview" Then watch = WhenPreview(Sub(p)
+                                  If button = "cmdPreview" Then watch = TestEnv.WhenShown(Of FrmPreview)(Sub(p)
                                                                                         pages = p.Viewer1.Document.Pages.ToList()
                                                                                         p.Close()
                                                                                     End Sub)
@@ -71,19 +71,6 @@ Public Class PrintTests
         CallByName(New ReportManager(), method, CallType.Method, _hed)
         If thrown IsNot Nothing Then Throw thrown
         Return pages
-    End Function
-
-    ''' <summary>Runs the action on the preview window once it shows (over the modal print dialog).</summary>
-    Private Shared Function WhenPreview(action As Action(Of FrmPreview)) As Timer
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim frm As FrmPreview = Application.OpenForms.OfType(Of FrmPreview)().FirstOrDefault(Function(p) p.Visible)
-                                   If frm Is Nothing Then Return
-                                   timer.Dispose()
-                                   action(frm)
-                               End Sub
-        timer.Start()
-        Return timer
     End Function
 
     Private Shared Function PageText(page As Page, name As String) As String

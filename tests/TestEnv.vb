@@ -32,17 +32,23 @@ Public Module TestEnv
 
     ''' <summary>Runs the action on the next modal form (a dialog or a message box, the newest first) once it shows.</summary>
     Public Function WhenModal(action As Action(Of Form)) As Timer
+        Return WhenForm(Function() Application.OpenForms.Cast(Of Form).Reverse().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible), action)
+    End Function
+
+    ''' <summary>Runs the action on the next form of type T once it shows (a modeless one too).</summary>
+    Public Function WhenShown(Of T As Form)(action As Action(Of T)) As Timer
+        Return WhenForm(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible), Sub(f) action(DirectCast(f, T)))
+    End Function
+
+    Private Function WhenForm(find As Func(Of Form), action As Action(Of Form)) As Timer
         Dim timer As New Timer With {.Interval = 50}
         Pending.Add(timer)
         AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse()
-                                       If f.Modal AndAlso f.Visible Then
-                                           timer.Stop()
-                                           timer.Dispose()
-                                           action(f)
-                                           Return
-                                       End If
-                                   Next
+                                   Dim f As Form = find()
+                                   If f Is Nothing Then Return
+                                   timer.Stop()
+                                   timer.Dispose()
+                                   action(f)
                                End Sub
         timer.Start()
         Return timer
