@@ -18,30 +18,7 @@ Public Class PrintTests
         Setting.Load()
         File.Delete(String.Format(FrmPrintDialog.XMLPATH, "Hagaki"))
         File.Delete(String.Format(FrmPrintDialog.XMLPATH, ""))
-        Dim ds As New DsData
-        Dim tok As DsData.TokRow = ds.Tok.NewTokRow()
-        tok.TokCd = 1
-        tok.TokNm1 = "山田商店"
-        tok.TokKeisho = "御中"
-        tok.TokYubinNo = "263-0023"
-        tok.TokAddr1 = "千葉市稲毛区緑町"
-        tok.TokAddr2 = "3丁目30-8　郵便ビル403号"
-        ds.Tok.AddTokRow(tok)
-        Dim jisha As DsData.JishaRow = ds.Jisha.NewJishaRow()
-        jisha.JishaCd = 1
-        jisha.JishaNm1 = "株式会社かんたん"
-        ds.Jisha.AddJishaRow(jisha)
-        _hed = ds.SeikyuHed.NewSeikyuHedRow()
-        _hed.BunshoKbn = 1
-        _hed.BunshoCd = 1
-        _hed.BunshoDate = #3/31/2014#
-        _hed.TokCd = 1
-        _hed.JishaCd = 1
-        _hed.OkurijoTitleStr = "請求書送付のご案内"
-        _hed.ZeiKbn = 2
-        _hed.ZeiNukiKin = 10000D
-        _hed.ZeiKin = 800D
-        ds.SeikyuHed.AddSeikyuHedRow(_hed)
+        _hed = ReportTests.NewInvoice(2)
     End Sub
 
     ''' <summary>

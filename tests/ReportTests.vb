@@ -18,7 +18,7 @@ Public Class ReportTests
     End Sub
 
     ''' <summary>An invoice of 10,000 before tax and 800 tax with its customer and company.</summary>
-    Private Shared Function NewInvoice(zeiKbn As Integer, Optional tokYubinNo As String = "263-0023",
+    Friend Shared Function NewInvoice(zeiKbn As Integer, Optional tokYubinNo As String = "263-0023",
                                        Optional tokAddr1 As String = "千葉市稲毛区緑町",
                                        Optional tokAddr2 As String = "3丁目30-8　郵便ビル403号") As DsData.SeikyuHedRow
         Dim ds As New DsData
