@@ -183,18 +183,22 @@ Public Class FrmMain
 
     Private Sub lnkAnnai_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lnkAnnai.Click
         Cursor.Current = Cursors.WaitCursor
-        ' The Tag must be set before this runs. A Nothing Tag throws here. Mono's shell execute
-        ' can't open an address, so on Unix it is handed to xdg-open.
-        If Environment.OSVersion.Platform = PlatformID.Unix Then
-            System.Diagnostics.Process.Start("xdg-open", lnkAnnai.Tag.ToString)
-        Else
-            System.Diagnostics.Process.Start(lnkAnnai.Tag.ToString)
-        End If
+        ' The Tag must be set before this runs. A Nothing Tag throws here.
+        OpenAddress(lnkAnnai.Tag.ToString)
     End Sub
 
     Private Sub picCM_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picCM.Click
         Cursor.Current = Cursors.WaitCursor
-        System.Diagnostics.Process.Start("http://shop.example/shop/html/")
+        OpenAddress("http://shop.example/shop/html/")
+    End Sub
+
+    ''' <summary>Mono's shell execute can't open an address, so on Unix it is handed to xdg-open.</summary>
+    Private Shared Sub OpenAddress(ByVal address As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", address)
+        Else
+            System.Diagnostics.Process.Start(address)
+        End If
     End Sub
 
     Private Sub bgwAnnai_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwAnnai.DoWork
@@ -628,7 +632,8 @@ Public Class FrmMain
         TreeView1.SelectedNode = FindTreeViewNode(_SeikyuHedRow.TokCd, _SeikyuHedRow.BunshoKbn, _SeikyuHedRow.BunshoCd)
         TreeView1.SelectedNode.Remove()
 
-        If TreeView1.SelectedNode.Level = 0 Then
+        ' Mono selects no node after removing the tree's last node.
+        If TreeView1.SelectedNode Is Nothing OrElse TreeView1.SelectedNode.Level = 0 Then
             TreeView1.SelectedNode = FindTreeViewNode(_SeikyuHedRow.TokCd, -1, -1)
         End If
         AddHandler TreeView1.AfterSelect, AddressOf Me.TreeView1_AfterSelect

@@ -293,6 +293,23 @@ Public Class MainFormTests
         Assert.Null(FindNode(frm, "あおば商事"))
     End Sub
 
+    <Fact>
+    Public Sub DeletingOnlyInvoiceOfCustomerSelectsItsNewNode()
+        Seed()
+        Dim frm As FrmMain = Start()
+        frm.dtpFrom.Value = #1/1/2020#
+        frm.TreeView1.SelectedNode = FindNode(frm, "古い請求")
+        TestEnv.WhenModal(Sub(f) f.DialogResult = DialogResult.Yes)
+        frm.cmdDelete.PerformClick()
+        Assert.Null(frm.Data.SeikyuHed.FindByBunshoKbnBunshoCd(1, 2))
+        Assert.Null(frm.Data.SeikyuBody.FindByBunshoKbnBunshoCdGyoNo(1, 2, 1))
+        Assert.Null(FindNode(frm, "古い請求"))
+        Assert.Same(FindNode(frm, "さくら工業").Nodes(0), frm.TreeView1.SelectedNode)
+        Assert.Equal(-1, frm.SeikyuHedRow.BunshoCd)
+        Assert.Equal(2, frm.SeikyuHedRow.TokCd)
+        Assert.Equal("", frm.ucSeikyu.txtSeiKenmei.Text)
+    End Sub
+
     Private Shared Sub TypeLine(uc As UcSeikyu, row As Integer, suu As String, tanka As String)
         Type(uc.pnlBody.Controls("txtSuu_" & row), suu)
         Type(uc.pnlBody.Controls("txtTanka_" & row), tanka)
@@ -394,6 +411,30 @@ Public Class MainFormTests
         frm.cmdSave.PerformClick()
         Assert.Equal("今月もよろしくお願いします。", frm.SeikyuHedRow.AnnaiStr)
         Assert.Empty(frm.SeikyuHedRow.GetSeikyuBodyRows())
+    End Sub
+
+    ''' <summary>The banner's address goes to xdg-open: a script first on PATH records what it is given.</summary>
+    <Fact>
+    Public Sub BannerOpensShopAddressThroughXdgOpen()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "KantanSeikyusho.Tests.xdg")
+        Directory.CreateDirectory(dir)
+        Dim record As String = Path.Combine(dir, "args")
+        File.Delete(record)
+        File.WriteAllText(Path.Combine(dir, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$@"" > " & record & ".tmp && mv " & record & ".tmp " & record & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(dir, "xdg-open")).WaitForExit()
+        Dim oldPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", dir & ":" & oldPath)
+        Try
+            TestEnv.FreshData(True)
+            Dim frm As FrmMain = Start()
+            Assert.True(frm.picCM.Visible)
+            TestEnv.Click(frm.picCM)
+            TestEnv.WaitFor(Function() File.Exists(record))
+            Assert.Equal("http://shop.example/shop/html/", File.ReadAllText(record).Trim())
+            Assert.Empty(Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+        End Try
     End Sub
 
     <Fact>

@@ -80,7 +80,7 @@ Public Class PrintTests
         Output(method, "cmdPrn")
         Dim pdf As String = Nothing
         TestEnv.WaitFor(Function()
-                            pdf = Directory.GetFiles(PDF_DIR).Except(before).FirstOrDefault()
+                            pdf = If(Directory.Exists(PDF_DIR), Directory.GetFiles(PDF_DIR), before).Except(before).FirstOrDefault()
                             Return pdf IsNot Nothing
                         End Function)
         ' pdftotext ends each page with a form feed; every page carries the customer's name.
