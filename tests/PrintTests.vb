@@ -97,12 +97,19 @@ Public Class PrintTests
         Assert.All(printed.Take(expected.Length), Sub(text) Assert.Contains("山田商店", text))
     End Sub
 
-    ''' <summary>The postcard's side and offsets are saved to PrinterHagaki.xml and come back on the next open.</summary>
+    ''' <summary>
+    ''' The postcard's side and offsets are saved to PrinterHagaki.xml and come back on the next open;
+    ''' the left offset is typed over its selected text, as Ctrl+A and typing do, and left with Tab.
+    ''' </summary>
     <Fact>
     Public Sub PostcardChoicesKeptForNextOpen()
         Dim previewed As List(Of Page) = Output("PrintHgSeikyusho", "cmdPreview", Sub(dlg)
                                                                                        dlg.rdoPrnKind_Naiyo.Checked = True
-                                                                                       dlg.nudMarginLeft.Value = 3
+                                                                                       dlg.nudMarginLeft.Focus()
+                                                                                       Dim edit As TextBox = dlg.nudMarginLeft.Controls.OfType(Of TextBox)().Single()
+                                                                                       edit.SelectAll()
+                                                                                       edit.SelectedText = "3"
+                                                                                       dlg.SelectNextControl(dlg.nudMarginLeft, True, True, True, True)
                                                                                        dlg.nudMarginTop.Value = -2
                                                                                    End Sub)
         Assert.Equal("¥10,800-", PageText(Assert.Single(previewed), "txtSeikin"))

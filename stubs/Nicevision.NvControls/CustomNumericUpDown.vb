@@ -8,6 +8,12 @@ Public Class CustomNumericUpDown
     ''' <summary>Kept only: Mono draws no text in a right-aligned up-down box, so it stays left-aligned.</summary>
     Public Shadows Property TextAlign() As HorizontalAlignment
 
+    ''' <summary>Mono's box can keep typed text out of Value; the text is taken in when the box loses the focus.</summary>
+    Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        ValidateEditText()
+        MyBase.OnLeave(e)
+    End Sub
+
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
         EnterKey.OnKeyDown(Me, IsEnterToNextControl, e)
         MyBase.OnKeyDown(e)
