@@ -166,6 +166,8 @@ Public Class FrmMain
             e.Cancel = True
             Return
         End If
+        ' Edits that printing wrote into the header are not saved: they are reverted.
+        If Not _SeikyuHedRow Is Nothing Then _SeikyuHedRow.RejectChanges()
         '仮文書削除
         Me.DeleteTempSeikyuData()
 
@@ -630,7 +632,8 @@ Public Class FrmMain
         '削除→選択されたツリービューを選択状態
         RemoveHandler TreeView1.AfterSelect, AddressOf Me.TreeView1_AfterSelect
         TreeView1.SelectedNode = FindTreeViewNode(_SeikyuHedRow.TokCd, _SeikyuHedRow.BunshoKbn, _SeikyuHedRow.BunshoCd)
-        TreeView1.SelectedNode.Remove()
+        ' A document that the kana or date filter hides has no node.
+        If TreeView1.SelectedNode IsNot Nothing Then TreeView1.SelectedNode.Remove()
 
         ' Mono selects no node after removing the tree's last node.
         If TreeView1.SelectedNode Is Nothing OrElse TreeView1.SelectedNode.Level = 0 Then
@@ -646,7 +649,8 @@ Public Class FrmMain
         Next
         _SeikyuHedRow.Delete()
 
-        Me._SeikyuHedRow = FindSeikyuHed(TreeView1.SelectedNode)
+        ' With its customer filtered out there is no 新規 node either: a new invoice for no customer.
+        Me._SeikyuHedRow = If(TreeView1.SelectedNode Is Nothing, CreateTempSeikyuHedRow(), FindSeikyuHed(TreeView1.SelectedNode))
 
         'コントロールにデータをセットする。
         SetSeikyuData()
@@ -684,6 +688,15 @@ Public Class FrmMain
                 rpmgr.PrintFsOkurijo(_SeikyuHedRow)
             End If
         End If
+
+        ' The printed lines are taken back out, the added ones before the deleted ones come back,
+        ' so the document's saved lines stay as they were until it is saved.
+        Dim sKey As String = String.Format("BunshoKbn = {0} AND BunshoCd = {1}", _SeikyuHedRow.BunshoKbn, _SeikyuHedRow.BunshoCd)
+        For Each state As DataViewRowState In New DataViewRowState() {DataViewRowState.Added, DataViewRowState.Deleted}
+            For Each row As DataRow In _dsData.SeikyuBody.Select(sKey, "", state)
+                row.RejectChanges()
+            Next
+        Next
 
     End Sub
 #End Region
@@ -1037,8 +1050,8 @@ Public Class FrmMain
         Dim row As DsData.SeikyuHedRow
         ' Body rows are deleted before the header. Deleting an Added header removes it outright.
         row = _dsData.SeikyuHed.FindByBunshoKbnBunshoCd(-1, -1)
-        ' Lines that printing wrote under (-1, -1) stay there when a save renumbers the header or
-        ' the header is rejected, so they are found by their key rather than through the header.
+        ' Lines under (-1, -1) are found by their key rather than through the header, which a save
+        ' may have renumbered or a reject removed.
         Dim iitem As DataRow
         For Each iitem In _dsData.SeikyuBody.Select("BunshoKbn = -1 AND BunshoCd = -1")
             iitem.Delete()

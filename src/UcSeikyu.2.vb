@@ -302,11 +302,11 @@ Partial Public Class UcSeikyu
 
         '明細
         Dim arr() As DsData.SeikyuBodyRow = hedRow.GetSeikyuBodyRows
-        ' The rows are collected into an array first, so removing them does not disturb the loop.
-        ' Remove drops them from the table outright instead of marking them Deleted.
+        ' The rows are collected into an array first, so deleting them does not disturb the loop.
+        ' Saved rows are marked Deleted, so printing can take its lines back out (cmdPrint_Click).
         Dim row As System.Data.DataRow
         For Each row In arr
-            row.Table.Rows.Remove(row)
+            row.Delete()
         Next row
 
         Dim dtBody As DsData.SeikyuBodyDataTable = Me.ParentForm.Data.SeikyuBody
@@ -507,13 +507,16 @@ Partial Public Class UcSeikyu
         ' The tax box doubles as the tax-category switch. Empty means inclusive, zero means no
         ' tax, and any other value means exclusive. This matches how SetSeikyu fills txtZei for
         ' each category, so clearing the box turns an exclusive invoice into an inclusive one.
-        If Me.txtZei.ValueIsNull Then
+        ' Only a typed change counts: an empty or zero box that is passed through keeps the category.
+        If Not Me.txtZei.Modified Then
+        ElseIf Me.txtZei.ValueIsNull Then
             Me._iZeiKbn = ZeiKbn.Uchi.Cd
         ElseIf Me.txtZei.Value = 0 Then
             Me._iZeiKbn = ZeiKbn.Nashi.Cd
         Else
             Me._iZeiKbn = ZeiKbn.Soto.Cd
         End If
+        Me.txtZei.Modified = False
         Me.SetZeiLabelStr()
 
         Me.SetTotalCalcKingaku()

@@ -117,6 +117,9 @@ Public Class CommonTests
         Assert.Same(ZeiKbn.Soto, ZeiKbn.Items.GetItem(2))
         Assert.Same(ZeiKbn.Uchi, ZeiKbn.Items.GetItem("内税"))
         Assert.Null(ZeiKbn.Items.GetItem(9))
+        Dim copy As ConstantItemCollection(Of ZeiKbn) = ZeiKbn.Items.Copy()
+        copy(0) = ZeiKbn.Soto
+        Assert.Same(ZeiKbn.Nashi, ZeiKbn.Items(0))
     End Sub
 
 End Class

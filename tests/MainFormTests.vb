@@ -108,15 +108,15 @@ Public Class MainFormTests
     Private Shared Sub Type(box As Control, text As String, Optional nextBox As Control = Nothing)
         box.Focus()
         box.Text = text
+        DirectCast(box, TextBoxBase).Modified = True
         If nextBox Is Nothing Then nextBox = box.Parent.Controls.Find("txtNo_1", False)(0)
         nextBox.Focus()
         Application.DoEvents()
     End Sub
 
     ''' <summary>
-    ''' Closes the window as its close box does. Mono validates every field on close, and the
-    ''' empty tax box of a new invoice then switches it to included tax, so the unsaved-input
-    ''' question may come: it is answered Yes.
+    ''' Closes the window as its close box does; the unsaved-input question may come: it is
+    ''' answered Yes.
     ''' </summary>
     Private Shared Sub CloseMain(frm As FrmMain)
         Using TestEnv.WhenModal(Sub(f) f.DialogResult = DialogResult.Yes)
@@ -308,6 +308,14 @@ Public Class MainFormTests
         Assert.Equal(-1, frm.SeikyuHedRow.BunshoCd)
         Assert.Equal(2, frm.SeikyuHedRow.TokCd)
         Assert.Equal("", frm.ucSeikyu.txtSeiKenmei.Text)
+
+        ' An invoice that the kana filter hides: deleted, and a new invoice for no customer shown.
+        frm.TreeView1.SelectedNode = FindNode(frm, "保守")
+        frm.rdoTokKana_Sa.Checked = True
+        TestEnv.WhenModal(Sub(f) f.DialogResult = DialogResult.Yes)
+        frm.cmdDelete.PerformClick()
+        Assert.Null(frm.Data.SeikyuHed.FindByBunshoKbnBunshoCd(1, 1))
+        Assert.Equal(-1, frm.SeikyuHedRow.TokCd)
     End Sub
 
     Private Shared Sub TypeLine(uc As UcSeikyu, row As Integer, suu As String, tanka As String)
@@ -321,6 +329,8 @@ Public Class MainFormTests
         Dim frm As FrmMain = Start()
         frm.TreeView1.SelectedNode = FindNode(frm, "あおば商事").Nodes(0)
         Dim uc As UcSeikyu = frm.ucSeikyu
+        ' Passing through the empty tax box keeps the customer's added tax.
+        uc.txtZei.Focus()
         TypeLine(uc, 1, "3", "333")
         TypeLine(uc, 2, "1.5", "333.33")
         Assert.Equal(499D, uc.txtKin_2.Value)
@@ -519,6 +529,18 @@ Public Class MainFormTests
         frm.cmdAdd.PerformClick()
         Assert.Equal("", frm.ucSeikyu.txtHinNm_1.Text)
         Assert.Empty(frm.Data.SeikyuBody.Select("BunshoCd = -1"))
+
+        ' A saved invoice edited, printed, and its changes discarded on closing.
+        frm.TreeView1.SelectedNode = FindNode(frm, "保守")
+        frm.ucSeikyu.txtSeiKenmei.Text = "捨てる件名"
+        frm.ucSeikyu.txtHinNm_1.Text = "捨てる行"
+        TestEnv.WhenModal(Sub(f) f.DialogResult = DialogResult.Cancel)
+        frm.cmdPrint.PerformClick()
+        CloseMain(frm)
+        Dim saved As New DsData
+        saved.ReadXml(FrmMain.DATA_PATH)
+        Assert.Equal("保守", saved.SeikyuHed.FindByBunshoKbnBunshoCd(1, 1).Kenmei)
+        Assert.Equal("保守", saved.SeikyuBody.FindByBunshoKbnBunshoCdGyoNo(1, 1, 1).HinNm)
     End Sub
 
     <Fact>

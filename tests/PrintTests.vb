@@ -103,6 +103,7 @@ Public Class PrintTests
     ''' </summary>
     <Fact>
     Public Sub PostcardChoicesKeptForNextOpen()
+        Output("PrintHgSeikyusho", "cmdPreview")
         Dim previewed As List(Of Page) = Output("PrintHgSeikyusho", "cmdPreview", Sub(dlg)
                                                                                        dlg.rdoPrnKind_Naiyo.Checked = True
                                                                                        dlg.nudMarginLeft.Focus()
@@ -113,6 +114,8 @@ Public Class PrintTests
                                                                                        dlg.nudMarginTop.Value = -2
                                                                                    End Sub)
         Assert.Equal("¥10,800-", PageText(Assert.Single(previewed), "txtSeikin"))
+        ' Both sides went duplex; one side goes back to simplex.
+        Assert.Contains("<Duplex>Simplex</Duplex>", File.ReadAllText(String.Format(FrmPrintDialog.XMLPATH, "Hagaki")))
 
         Dim restored As String = Nothing
         Output("PrintHgSeikyusho", "cmdExit", Sub(dlg) restored = String.Join(",", dlg.rdoPrnKind_Naiyo.Checked, dlg.nudMarginLeft.Value, dlg.nudMarginTop.Value))

@@ -157,6 +157,7 @@ Public Class ColorComboBox
             Using foreBrush As SolidBrush = New SolidBrush(fc)
                 e.Graphics.DrawString(text, e.Font, foreBrush, recColor2, sf)
             End Using
+            sf.Dispose()
 
 
             '--- 色見本

@@ -161,9 +161,8 @@ Public Class CsNumericTextBox
         ' Only a FixedSingle border is recolored. Width-1 and Height-1 keep the outline inside the
         ' client area, e.g. a 100x20 client gives an outline over pixels 0–99 and 0–19.
         If BorderStyle <> BorderStyle.FixedSingle Then Exit Sub
-        Dim g As Graphics = CreateGraphics()
         Dim rect As Rectangle = ClientRectangle
-        Using p As Pen = New Pen(BorderColor)
+        Using g As Graphics = CreateGraphics(), p As Pen = New Pen(BorderColor)
             g.DrawRectangle(p, rect.X, rect.Y, rect.Width - 1, rect.Height - 1)
         End Using
     End Sub
@@ -180,15 +179,15 @@ Public Class CsNumericTextBox
             Case HorizontalAlignment.Center : sFormat.Alignment = StringAlignment.Center
             Case HorizontalAlignment.Right : sFormat.Alignment = StringAlignment.Far
         End Select
-        Dim g As Graphics = CreateGraphics()
         Dim rect As Rectangle = ClientRectangle
-        Using fore As SolidBrush = New SolidBrush(ForeColor), back As SolidBrush = New SolidBrush(BackColor), p As Pen = New Pen(BorderColor)
+        Using g As Graphics = CreateGraphics(), fore As SolidBrush = New SolidBrush(ForeColor), back As SolidBrush = New SolidBrush(BackColor), p As Pen = New Pen(BorderColor)
             g.FillRectangle(back, rect)
             ' The text top is fixed at 2 pixels and is not vertically centered.
             g.DrawString(Text, Font, fore, New RectangleF(rect.X, 2, rect.Width, rect.Height), sFormat)
             ' This border is drawn whatever the BorderStyle is, unlike CustomDrawRectangle.
             g.DrawRectangle(p, rect.X, rect.Y, rect.Width - 1, rect.Height - 1)
         End Using
+        sFormat.Dispose()
     End Sub
 
 #End Region

@@ -153,9 +153,8 @@ Public Class CsTextBox
     Protected Overridable Sub CustomDrawRectangle()
         ' Only a FixedSingle border is recolored, inside the client area.
         If BorderStyle <> BorderStyle.FixedSingle Then Exit Sub
-        Dim g As Graphics = CreateGraphics()
         Dim rect As Rectangle = ClientRectangle
-        Using p As Pen = New Pen(BorderColor)
+        Using g As Graphics = CreateGraphics(), p As Pen = New Pen(BorderColor)
             g.DrawRectangle(p, rect.X, rect.Y, rect.Width - 1, rect.Height - 1)
         End Using
     End Sub
@@ -180,6 +179,7 @@ Public Class CsTextBox
         ' Text is read through the TextBox type, so a member shadowing Text in a derived class is
         ' not used. No border is drawn here; that is left to CustomDrawRectangle.
         TextRenderer.DrawText(g, CType(Me, TextBox).Text, Font, rect, ForeColor, BackColor, flags)
+        g.Dispose()
     End Sub
 
 #End Region

@@ -125,7 +125,7 @@ Public Class CustumPaper
   End Structure
 
   <DllImport("winspool.drv", EntryPoint:="OpenPrinter", SetLastError:=True, CharSet:=CharSet.Auto)> _
-  Private Shared Function OpenPrinter(<MarshalAs(UnmanagedType.LPTStr)> ByVal pPrinterName As String, ByRef phPrinter As IntPtr, ByVal pDefault As PRINTER_DEFAULTS) As Integer
+  Private Shared Function OpenPrinter(<MarshalAs(UnmanagedType.LPTStr)> ByVal pPrinterName As String, ByRef phPrinter As IntPtr, ByRef pDefault As PRINTER_DEFAULTS) As Integer
   End Function
 
   <DllImport("winspool.drv", EntryPoint:="ClosePrinter", SetLastError:=True, CharSet:=CharSet.Auto)> _

@@ -208,7 +208,7 @@ Public Class FrmPrintDialog
         End If
 
 
-        If rdoPrnKind_Both.Checked Then _PrinterSettings.Duplex = Printing.Duplex.Horizontal
+        _PrinterSettings.Duplex = If(rdoPrnKind_Both.Checked, Printing.Duplex.Horizontal, Printing.Duplex.Simplex)
 
         '印刷面の設定
         _PrinterSettings.PrintKind = CsPrinterSettings.PrintKindType.None

@@ -36,7 +36,10 @@ Public Class ConstantItemCollection(Of TValue As KantanSeikyusho.Common.Constant
 
 #Region "IClone関連"
     Private Function System_CloneObject() As Object Implements System.ICloneable.Clone
-        Return Me.MemberwiseClone
+        ' A list of its own: a member-wise clone would share the item array with this one.
+        Dim copy As New ConstantItemCollection(Of TValue)
+        copy.AddRange(Me)
+        Return copy
     End Function
 #End Region
 
