@@ -208,7 +208,12 @@ Public Class FrmPrintDialog
         End If
 
 
-        _PrinterSettings.Duplex = If(rdoPrnKind_Both.Checked, Printing.Duplex.Horizontal, Printing.Duplex.Simplex)
+        If rdoPrnKind_Both.Checked Then
+            _PrinterSettings.Duplex = Printing.Duplex.Horizontal
+        ElseIf grpPrnKind.Enabled Then
+            ' One side of a postcard prints simplex, whatever an earlier both-sides choice saved.
+            _PrinterSettings.Duplex = Printing.Duplex.Simplex
+        End If
 
         '印刷面の設定
         _PrinterSettings.PrintKind = CsPrinterSettings.PrintKindType.None
