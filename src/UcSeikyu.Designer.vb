@@ -816,10 +816,10 @@ Partial Class UcSeikyu
         'txtTani_17
         '
         Me.txtTani_17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
+        Me.InitializeLowerRows()
+        Me.InitializeMiddleRows()
+        Me.InitializeUpperRows()
+        Me.InitializeHeader()
 
     End Sub
 

@@ -8,7 +8,7 @@ Partial Public Class UcSeikyu
     '''Modification prohibited
     '''</remarks>
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeUpperRows()
 
         '
         'txtTanka_7

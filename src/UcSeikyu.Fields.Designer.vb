@@ -1,5 +1,79 @@
-Partial Public Class UcSeikyu
+Partial Class UcSeikyu
     Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents pnlJisha As System.Windows.Forms.Panel
+    Friend WithEvents lblJishaFax As System.Windows.Forms.Label
+    Friend WithEvents lblJishaTel As System.Windows.Forms.Label
+    Friend WithEvents lblJishaNm2 As System.Windows.Forms.Label
+    Friend WithEvents lblJishaYubinNo As System.Windows.Forms.Label
+    Friend WithEvents lblJishaAdr1 As System.Windows.Forms.Label
+    Friend WithEvents lblJishaNm1 As System.Windows.Forms.Label
+    Friend WithEvents lblJishaAdr2 As System.Windows.Forms.Label
+    Friend WithEvents pnlTok As System.Windows.Forms.Panel
+    Friend WithEvents lblTokNm2 As System.Windows.Forms.Label
+    Friend WithEvents lblTokKeisho As System.Windows.Forms.Label
+    Friend WithEvents lblTokNm1 As System.Windows.Forms.Label
+    Friend WithEvents txtSeiKenmei As CsControl.CsTextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtNo_1 As CsControl.CsTextBox
+    Friend WithEvents txtHinNm_1 As CsControl.CsTextBox
+    Friend WithEvents txtTani_1 As CsControl.CsTextBox
+    Friend WithEvents txtTanka_1 As CsControl.CsNumericTextBox
+    Friend WithEvents txtKin_1 As CsControl.CsNumericTextBox
+    Friend WithEvents pnlBody As System.Windows.Forms.Panel
+    Friend WithEvents txtKin_15 As CsControl.CsNumericTextBox
+    Friend WithEvents txtSuu_15 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTanka_15 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTani_15 As CsControl.CsTextBox
+    Friend WithEvents txtHinNm_15 As CsControl.CsTextBox
+    Friend WithEvents txtNo_15 As CsControl.CsTextBox
+    Friend WithEvents txtKin_14 As CsControl.CsNumericTextBox
+    Friend WithEvents txtSuu_14 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTanka_14 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTani_14 As CsControl.CsTextBox
+    Friend WithEvents txtHinNm_14 As CsControl.CsTextBox
+    Friend WithEvents txtNo_14 As CsControl.CsTextBox
+    Friend WithEvents txtKin_13 As CsControl.CsNumericTextBox
+    Friend WithEvents txtSuu_13 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTanka_13 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTani_13 As CsControl.CsTextBox
+    Friend WithEvents txtHinNm_13 As CsControl.CsTextBox
+    Friend WithEvents txtNo_13 As CsControl.CsTextBox
+    Friend WithEvents txtKin_12 As CsControl.CsNumericTextBox
+    Friend WithEvents txtSuu_12 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTanka_12 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTani_12 As CsControl.CsTextBox
+    Friend WithEvents txtHinNm_12 As CsControl.CsTextBox
+    Friend WithEvents txtNo_12 As CsControl.CsTextBox
+    Friend WithEvents txtKin_11 As CsControl.CsNumericTextBox
+    Friend WithEvents txtSuu_11 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTanka_11 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTani_11 As CsControl.CsTextBox
+    Friend WithEvents txtHinNm_11 As CsControl.CsTextBox
+    Friend WithEvents txtNo_11 As CsControl.CsTextBox
+    Friend WithEvents txtKin_10 As CsControl.CsNumericTextBox
+    Friend WithEvents txtSuu_10 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTanka_10 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTani_10 As CsControl.CsTextBox
+    Friend WithEvents txtHinNm_10 As CsControl.CsTextBox
+    Friend WithEvents txtNo_10 As CsControl.CsTextBox
+    Friend WithEvents txtKin_9 As CsControl.CsNumericTextBox
+    Friend WithEvents txtSuu_9 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTanka_9 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTani_9 As CsControl.CsTextBox
+    Friend WithEvents txtHinNm_9 As CsControl.CsTextBox
+    Friend WithEvents txtNo_9 As CsControl.CsTextBox
+    Friend WithEvents txtKin_8 As CsControl.CsNumericTextBox
+    Friend WithEvents txtSuu_8 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTanka_8 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTani_8 As CsControl.CsTextBox
+    Friend WithEvents txtHinNm_8 As CsControl.CsTextBox
+    Friend WithEvents txtNo_8 As CsControl.CsTextBox
+    Friend WithEvents txtKin_7 As CsControl.CsNumericTextBox
+    Friend WithEvents txtSuu_7 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTanka_7 As CsControl.CsNumericTextBox
+    Friend WithEvents txtTani_7 As CsControl.CsTextBox
+    Friend WithEvents txtHinNm_7 As CsControl.CsTextBox
 
     Friend WithEvents txtNo_7 As KantanSeikyusho.CsControl.CsTextBox
     Friend WithEvents txtKin_6 As KantanSeikyusho.CsControl.CsNumericTextBox

@@ -5,7 +5,7 @@ Partial Public Class UcSeikyu
     'Windows フォーム デザイナを使用して変更できます。  
     'コード エディタを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeLowerRows()
         '
         'txtTani_17
         '

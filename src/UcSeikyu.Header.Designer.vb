@@ -5,7 +5,7 @@ Partial Class UcSeikyu
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeHeader()
         Me.txtTanka_1.TabIndex = 10
         Me.txtTanka_1.Text = "999,999,999"
         Me.txtTanka_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
