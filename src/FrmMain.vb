@@ -235,15 +235,15 @@ Public Class FrmMain
             Return
         End If
 
-        Dim ctls As Control
-        Dim rdos As RadioButton
-        For Each ctls In Me.pnlTreeViewSearch.Controls
-            If TypeOf ctls Is RadioButton Then
-                rdos = DirectCast(ctls, RadioButton)
-                If rdos.Checked Then
-                    rdos.BackColor = TOKSEARCH_COL_ACT
+        Dim ctl As Control
+        Dim rdo As RadioButton
+        For Each ctl In Me.pnlTreeViewSearch.Controls
+            If TypeOf ctl Is RadioButton Then
+                rdo = DirectCast(ctl, RadioButton)
+                If rdo.Checked Then
+                    rdo.BackColor = TOKSEARCH_COL_ACT
                 Else
-                    rdos.BackColor = TOKSEARCH_COL_DEF
+                    rdo.BackColor = TOKSEARCH_COL_DEF
                 End If
             End If
         Next
@@ -874,13 +874,13 @@ Public Class FrmMain
 
             '得意先(デフォルト順)
             Dim nodeList As New List(Of TreeNode)
-            Dim arrList As List(Of TreeNode)
+            Dim childNodes As List(Of TreeNode)
             Dim node As TreeNode
             Dim item As TreeNode
             Dim cms As ContextMenuStrip
 
             For Each rowTok In rarrTok
-                arrList = New List(Of TreeNode)
+                childNodes = New List(Of TreeNode)
 
                 '新規・未入力文書
                 node = New TreeNode
@@ -888,7 +888,7 @@ Public Class FrmMain
                 ' follow, newest first, from the dtpFrom date onward.
                 node.Text = "新規"
                 node.Tag = New nodeinfo(rowTok.TokCd, -1, -1)
-                arrList.Add(node)
+                childNodes.Add(node)
 
                 '(得意先 → 日付 → 文書)
                 Dim sWhere As String
@@ -900,7 +900,7 @@ Public Class FrmMain
                     item = New TreeNode
                     item.Text = rowSei.BunshoDate.ToString("yyyy/MM/dd") & "　" & rowSei.Kenmei
                     item.Tag = New nodeinfo(rowSei.TokCd, rowSei.BunshoKbn, rowSei.BunshoCd)
-                    arrList.Add(item)
+                    childNodes.Add(item)
                 Next
 
                 'ルートノード
@@ -922,7 +922,7 @@ Public Class FrmMain
                 item.ContextMenuStrip = cms
 
                 '子アイテム追加
-                item.Nodes.AddRange(arrList.ToArray)
+                item.Nodes.AddRange(childNodes.ToArray)
                 nodeList.Add(item)
             Next
 
@@ -1052,9 +1052,9 @@ Public Class FrmMain
         row = _dsData.SeikyuHed.FindByBunshoKbnBunshoCd(-1, -1)
         ' Lines under (-1, -1) are found by their key rather than through the header, which a save
         ' may have renumbered or a reject removed.
-        Dim iitem As DataRow
-        For Each iitem In _dsData.SeikyuBody.Select("BunshoKbn = -1 AND BunshoCd = -1")
-            iitem.Delete()
+        Dim item As DataRow
+        For Each item In _dsData.SeikyuBody.Select("BunshoKbn = -1 AND BunshoCd = -1")
+            item.Delete()
         Next
         If Not row Is Nothing Then
             row.Delete()
@@ -1096,15 +1096,15 @@ Public Class FrmMain
     ''' <summary>
     ''' コントロールの有効状態制御イベント
     ''' </summary>
-    ''' <param name="sender"></param>
+    ''' <param name="row"></param>
     ''' <remarks>
     ''' 請求データ行(_SeikyuHedRow)に変更があり再設定イベントが実行されたとき呼び出す
     ''' </remarks>
-    Private Sub SetControlCondition(ByVal sender As Object)
+    Private Sub SetControlCondition(ByVal row As Object)
 
         ' Callers always pass _SeikyuHedRow. BunshoCd -1 marks an unsaved document, which cannot
         ' be deleted or copied.
-        If sender.Equals(_SeikyuHedRow) Then
+        If row.Equals(_SeikyuHedRow) Then
             '未入力新規データ・または新規追加後の行状
             If _SeikyuHedRow.BunshoCd = -1 Then
                 '削除・コピーボタン 無効
@@ -1184,86 +1184,86 @@ Public Class FrmMain
 
         '自社10個
         Dim i As Integer
-        Dim seiHgJ As DsData.JishaRow
+        Dim rowJisha As DsData.JishaRow
         For i = 0 To 9
-            seiHgJ = Me._dsData.Jisha.NewJishaRow
-            seiHgJ.JishaCd = i + 1
+            rowJisha = Me._dsData.Jisha.NewJishaRow
+            rowJisha.JishaCd = i + 1
             If i = 0 Then
-                seiHgJ.DefaultFlg = True
+                rowJisha.DefaultFlg = True
             Else
-                seiHgJ.DefaultFlg = False
+                rowJisha.DefaultFlg = False
             End If
-            seiHgJ.JishaNm1 = "自社名" & (i + 1).ToString("00")
-            seiHgJ.JishaNm2 = ""
-            seiHgJ.JishaYubinNo = ""
-            seiHgJ.JishaAddr1 = ""
-            seiHgJ.JishaAddr2 = ""
-            seiHgJ.JishaTel = ""
-            seiHgJ.JishaFax = ""
-            seiHgJ.FurikomiStr = ""
-            Me._dsData.Jisha.AddJishaRow(seiHgJ)
+            rowJisha.JishaNm1 = "自社名" & (i + 1).ToString("00")
+            rowJisha.JishaNm2 = ""
+            rowJisha.JishaYubinNo = ""
+            rowJisha.JishaAddr1 = ""
+            rowJisha.JishaAddr2 = ""
+            rowJisha.JishaTel = ""
+            rowJisha.JishaFax = ""
+            rowJisha.FurikomiStr = ""
+            Me._dsData.Jisha.AddJishaRow(rowJisha)
         Next
 
         '得意先100件
-        Dim seiHgT As DsData.TokRow
+        Dim rowTok As DsData.TokRow
         For i = 0 To 99
-            seiHgT = Me._dsData.Tok.NewTokRow
-            seiHgT.TokCd = i + 1
-            seiHgT.TokKana = ""
-            seiHgT.TokNm1 = "得意先" & (i + 1).ToString("000")
-            seiHgT.TokNm2 = ""
-            seiHgT.TokYubinNo = ""
-            seiHgT.TokAddr1 = ""
-            seiHgT.TokAddr2 = ""
-            seiHgT.TokKeisho = ""
-            seiHgT.ZeiKbn = Setting.Instance.ZeiKbn.Cd
-            seiHgT.ZeiMarumeKbn = Setting.Instance.ZeiMarumeKbn.Cd
-            seiHgT.KinMarumeKbn = Setting.Instance.KinMarumeKbn.Cd
-            seiHgT.PrnTypeKbn = Constant.PrnTypeKbn.Hagaki.Cd
-            Me._dsData.Tok.AddTokRow(seiHgT)
+            rowTok = Me._dsData.Tok.NewTokRow
+            rowTok.TokCd = i + 1
+            rowTok.TokKana = ""
+            rowTok.TokNm1 = "得意先" & (i + 1).ToString("000")
+            rowTok.TokNm2 = ""
+            rowTok.TokYubinNo = ""
+            rowTok.TokAddr1 = ""
+            rowTok.TokAddr2 = ""
+            rowTok.TokKeisho = ""
+            rowTok.ZeiKbn = Setting.Instance.ZeiKbn.Cd
+            rowTok.ZeiMarumeKbn = Setting.Instance.ZeiMarumeKbn.Cd
+            rowTok.KinMarumeKbn = Setting.Instance.KinMarumeKbn.Cd
+            rowTok.PrnTypeKbn = Constant.PrnTypeKbn.Hagaki.Cd
+            Me._dsData.Tok.AddTokRow(rowTok)
         Next
 
         '得意先1件ごとに請求24件 12ヶ月*2年
         Dim t As Integer
         Dim k As Integer
         Dim j As Integer
-        Dim seiHgH As DsData.SeikyuHedRow
-        Dim seiHgB As DsData.SeikyuBodyRow
+        Dim rowHed As DsData.SeikyuHedRow
+        Dim rowBody As DsData.SeikyuBodyRow
         t = 0
         For i = 0 To Me._dsData.Tok.Rows.Count - 1
             For j = 0 To 23
                 t += 1
-                seiHgH = Me._dsData.SeikyuHed.NewSeikyuHedRow
+                rowHed = Me._dsData.SeikyuHed.NewSeikyuHedRow
                 ' t runs from 1 to 2400 across all customers, so every BunshoCd is unique.
-                seiHgH.BunshoCd = t
-                seiHgH.BunshoDate = #1/1/2009#.AddMonths(j)
-                seiHgH.TokCd = i + 1
-                seiHgH.JishaCd = 1
-                seiHgH.Kenmei = "件名"
-                seiHgH.AnnaiStr = Setting.Instance.SeikyuAnnaiStr
-                seiHgH.OkurijoTitleStr = Setting.Instance.SeikyuOkurijoTitleStr
-                seiHgH.OkurijoAnnaiStr = Setting.Instance.SeikyuOkurijoAnnaiStr
-                seiHgH.OkurijoMemoStr = Setting.Instance.SeikyuOkurijoMemoStr
-                seiHgH.ZeiKbn = Setting.Instance.ZeiKbn.Cd
-                seiHgH.ZeiMarumeKbn = Setting.Instance.ZeiMarumeKbn.Cd
-                seiHgH.KinMarumeKbn = Setting.Instance.KinMarumeKbn.Cd
+                rowHed.BunshoCd = t
+                rowHed.BunshoDate = #1/1/2009#.AddMonths(j)
+                rowHed.TokCd = i + 1
+                rowHed.JishaCd = 1
+                rowHed.Kenmei = "件名"
+                rowHed.AnnaiStr = Setting.Instance.SeikyuAnnaiStr
+                rowHed.OkurijoTitleStr = Setting.Instance.SeikyuOkurijoTitleStr
+                rowHed.OkurijoAnnaiStr = Setting.Instance.SeikyuOkurijoAnnaiStr
+                rowHed.OkurijoMemoStr = Setting.Instance.SeikyuOkurijoMemoStr
+                rowHed.ZeiKbn = Setting.Instance.ZeiKbn.Cd
+                rowHed.ZeiMarumeKbn = Setting.Instance.ZeiMarumeKbn.Cd
+                rowHed.KinMarumeKbn = Setting.Instance.KinMarumeKbn.Cd
                 ' This equals the sum of the line amounts: (1 + 2 + … + 15) × 1000 = 120 × 1000 =
                 ' 120000.
-                seiHgH.ZeiNukiKin = 120000
-                seiHgH.ZeiKin = 6132
-                Me._dsData.SeikyuHed.AddSeikyuHedRow(seiHgH)
+                rowHed.ZeiNukiKin = 120000
+                rowHed.ZeiKin = 6132
+                Me._dsData.SeikyuHed.AddSeikyuHedRow(rowHed)
 
                 For k = 0 To 14
-                    seiHgB = Me._dsData.SeikyuBody.NewSeikyuBodyRow
-                    seiHgB.BunshoCd = seiHgH.BunshoCd
-                    seiHgB.GyoNo = k + 1
-                    seiHgB.NoStr = (k + 1).ToString("0000")
-                    seiHgB.HinNm = "品名" & k + 1
-                    seiHgB.MeiSuu = k + 1
-                    seiHgB.MeiTani = "本"
-                    seiHgB.MeiTanka = 1000
-                    seiHgB.MeiKin = seiHgB.MeiSuu * seiHgB.MeiTanka
-                    Me._dsData.SeikyuBody.AddSeikyuBodyRow(seiHgB)
+                    rowBody = Me._dsData.SeikyuBody.NewSeikyuBodyRow
+                    rowBody.BunshoCd = rowHed.BunshoCd
+                    rowBody.GyoNo = k + 1
+                    rowBody.NoStr = (k + 1).ToString("0000")
+                    rowBody.HinNm = "品名" & k + 1
+                    rowBody.MeiSuu = k + 1
+                    rowBody.MeiTani = "本"
+                    rowBody.MeiTanka = 1000
+                    rowBody.MeiKin = rowBody.MeiSuu * rowBody.MeiTanka
+                    Me._dsData.SeikyuBody.AddSeikyuBodyRow(rowBody)
                 Next
             Next
         Next

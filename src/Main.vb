@@ -8,11 +8,11 @@ Public Class Main
     <STAThread()>
     Public Shared Sub Main(args() As String)
         '多重起動禁止
-        Dim mt1 As System.Threading.Mutex
+        Dim singleInstanceMutex As System.Threading.Mutex
         Dim blnIsCreated As Boolean
         ' blnIsCreated is False when another process already created this named mutex, so a second
         ' copy stops here.
-        mt1 = New Mutex(True, "SimpleSeikyusho", blnIsCreated)
+        singleInstanceMutex = New Mutex(True, "SimpleSeikyusho", blnIsCreated)
         If blnIsCreated = False Then
             Common.MsgBox.ShowErr("多重起動はできません。")
             Return
@@ -27,7 +27,7 @@ Public Class Main
 
         ' Run returns only after the main form closes, so the mutex stays owned for the whole
         ' session.
-        mt1.ReleaseMutex()
+        singleInstanceMutex.ReleaseMutex()
     End Sub
 
     Public Shared Sub Application_ThreadException(sender As Object, e As System.Threading.ThreadExceptionEventArgs)

@@ -5,7 +5,7 @@ Partial Public Class RptFsSeikyusho
 #Region " メンバ変数 "
     Private _SeiHedRow As DsData.SeikyuHedRow
     Private _iBodyIdx As Integer = 0
-    Private I As Integer
+    Private _iRowCnt As Integer
 #End Region
 
 #Region " コンストラクタ "
@@ -29,12 +29,12 @@ Partial Public Class RptFsSeikyusho
 
     Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
         ' 背景色を1行おきに設定
-        If I Mod 2 = 0 Then
+        If _iRowCnt Mod 2 = 0 Then
             shpDetailBackColor.BackColor = System.Drawing.Color.Transparent
         Else
             shpDetailBackColor.BackColor = Setting.Instance.BodyColor.AlternateBackColor
         End If
-        I = I + 1
+        _iRowCnt = _iRowCnt + 1
     End Sub
 
     Private Sub RptFsSeikyusho_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DataInitialize

@@ -59,7 +59,7 @@ Public Class RptHgSeikyusho
 
             ' 明細部にデータを渡す
             Dim rowBodys As DsData.SeikyuBodyRow() = _SeiHedRow.GetSeikyuBodyRows
-            Dim dtlSuu As Decimal
+            Dim dVal As Decimal
             ' 明細データがない場合、nullを渡そうとするとエラーになるため対策
             If rowBodys.Length = 0 And _iBodyIdx = 0 Then
                 ' nullだとエラーになるので空文字を渡す。
@@ -82,21 +82,21 @@ Public Class RptHgSeikyusho
                 If rowBodys(_iBodyIdx).IsMeiSuuNull = True Then
                     Me.Fields("MeiSuu").Value = String.Empty
                 Else
-                    dtlSuu = rowBodys(_iBodyIdx).MeiSuu
-                    Me.Fields("MeiSuu").Value = dtlSuu.ToString(Setting.Instance.FormatStrSuu)
+                    dVal = rowBodys(_iBodyIdx).MeiSuu
+                    Me.Fields("MeiSuu").Value = dVal.ToString(Setting.Instance.FormatStrSuu)
                 End If
                 Me.Fields("MeiTani").Value = rowBodys(_iBodyIdx).MeiTani
                 If rowBodys(_iBodyIdx).IsMeiTankaNull = True Then
                     Me.Fields("MeiTanka").Value = String.Empty
                 Else
-                    dtlSuu = rowBodys(_iBodyIdx).MeiTanka
-                    Me.Fields("MeiTanka").Value = dtlSuu.ToString(Setting.Instance.FormatStrTanka)
+                    dVal = rowBodys(_iBodyIdx).MeiTanka
+                    Me.Fields("MeiTanka").Value = dVal.ToString(Setting.Instance.FormatStrTanka)
                 End If
                 If rowBodys(_iBodyIdx).IsMeiKinNull = True Then
                     Me.Fields("MeiKin").Value = String.Empty
                 Else
-                    dtlSuu = rowBodys(_iBodyIdx).MeiKin
-                    Me.Fields("MeiKin").Value = dtlSuu.ToString("#,##0")
+                    dVal = rowBodys(_iBodyIdx).MeiKin
+                    Me.Fields("MeiKin").Value = dVal.ToString("#,##0")
                 End If
             End If
             ' Totals are set again on every fetch from the header row. Example with 10,000 before
@@ -105,27 +105,27 @@ Public Class RptHgSeikyusho
             ' unset.
             Select Case .ZeiKbn
                 Case Common.Constant.ZeiKbn.Nashi.Cd
-                    dtlSuu = .ZeiNukiKin
-                    Me.Fields("ZeiNukiKin").Value = dtlSuu.ToString("#,##0")
+                    dVal = .ZeiNukiKin
+                    Me.Fields("ZeiNukiKin").Value = dVal.ToString("#,##0")
                     Me.Fields("Zeikin").Value = 0
 
-                    dtlSuu = .ZeiNukiKin
-                    Me.Fields("GokeiKin").Value = dtlSuu.ToString("#,##0")
+                    dVal = .ZeiNukiKin
+                    Me.Fields("GokeiKin").Value = dVal.ToString("#,##0")
                 Case Common.Constant.ZeiKbn.Uchi.Cd
-                    dtlSuu = .ZeiNukiKin + .ZeiKin
-                    Me.Fields("ZeiNukiKin").Value = dtlSuu.ToString("#,##0")
+                    dVal = .ZeiNukiKin + .ZeiKin
+                    Me.Fields("ZeiNukiKin").Value = dVal.ToString("#,##0")
                     Me.Fields("Zeikin").Value = String.Empty
 
-                    dtlSuu = .ZeiNukiKin + .ZeiKin
-                    Me.Fields("GokeiKin").Value = dtlSuu.ToString("#,##0")
+                    dVal = .ZeiNukiKin + .ZeiKin
+                    Me.Fields("GokeiKin").Value = dVal.ToString("#,##0")
                 Case Common.Constant.ZeiKbn.Soto.Cd
-                    dtlSuu = .ZeiNukiKin
-                    Me.Fields("ZeiNukiKin").Value = dtlSuu.ToString("#,##0")
-                    dtlSuu = .ZeiKin
-                    Me.Fields("Zeikin").Value = dtlSuu.ToString("#,##0")
+                    dVal = .ZeiNukiKin
+                    Me.Fields("ZeiNukiKin").Value = dVal.ToString("#,##0")
+                    dVal = .ZeiKin
+                    Me.Fields("Zeikin").Value = dVal.ToString("#,##0")
 
-                    dtlSuu = .ZeiNukiKin + .ZeiKin
-                    Me.Fields("GokeiKin").Value = dtlSuu.ToString("#,##0")
+                    dVal = .ZeiNukiKin + .ZeiKin
+                    Me.Fields("GokeiKin").Value = dVal.ToString("#,##0")
             End Select
         End With
 
@@ -136,17 +136,17 @@ Public Class RptHgSeikyusho
     End Sub
 
     ' スタイル適用（行ごとの色付け）
-    Dim I As Integer
+    Dim _iRowCnt As Integer
     Private Sub Detail_Format(ByVal sender As Object, _
                     ByVal e As System.EventArgs) Handles Detail.Format
 
-        If I Mod 2 = 0 Then
+        If _iRowCnt Mod 2 = 0 Then
             Me.shpDetailBackColor.BackColor = System.Drawing.Color.Transparent
         Else
             Me.shpDetailBackColor.BackColor = Setting.Instance.BodyColor.AlternateBackColor
         End If
 
-        I += 1
+        _iRowCnt += 1
 
     End Sub
 

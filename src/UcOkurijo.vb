@@ -51,18 +51,18 @@ Public Class UcOkurijo
 
 #Region "得意先、自社ラベル設定"
     Public Sub SetTokuisaki()
-        Dim r = ParentForm.TokRow
+        Dim tokRow = ParentForm.TokRow
 
-        If r Is Nothing Then
+        If tokRow Is Nothing Then
             lblTokNm1.Text = "得意先名１"
             lblTokNm2.Text = "得意先名２"
             lblTokKeisho.Text = "敬称"
             ' Gray marks placeholder text when no customer is chosen.
             pnlTok.ForeColor = Color.DarkGray
         Else
-            lblTokNm1.Text = r.TokNm1
-            lblTokNm2.Text = r.TokNm2
-            lblTokKeisho.Text = r.TokKeisho
+            lblTokNm1.Text = tokRow.TokNm1
+            lblTokNm2.Text = tokRow.TokNm2
+            lblTokKeisho.Text = tokRow.TokKeisho
             pnlTok.ForeColor = Color.Black
         End If
 

@@ -28,24 +28,24 @@ Partial Public Class UcSeikyu
         ''' -1.
         ''' </summary>
         Public Shared Function GetControlInfo(ByVal name As String) As ControlInfo
-            Dim ctls As New ControlInfo
+            Dim info As New ControlInfo
             Dim idx As Integer = name.LastIndexOf("_")
             If idx = -1 Then
-                ctls.Name = name
+                info.Name = name
             Else
-                ctls.Name = name.Substring(0, idx)
+                info.Name = name.Substring(0, idx)
                 Dim bdidxStr As String = name.Substring(idx + 1)
                 If bdidxStr = "m" Then
-                    ctls.IsMidashi = True
+                    info.IsMidashi = True
                 Else
                     Dim bodyIndex As Integer
                     If Integer.TryParse(bdidxStr, bodyIndex) Then
-                        ctls.IsBody = True
-                        ctls.Index = bodyIndex
+                        info.IsBody = True
+                        info.Index = bodyIndex
                     End If
                 End If
             End If
-            Return ctls
+            Return info
         End Function
     End Class
 
@@ -112,9 +112,9 @@ Partial Public Class UcSeikyu
         ' Every row label is visited so the arrow image is set on the entered row and cleared on
         ' all others, leaving exactly one.
         For Each ctl As Control In pnlBody.Controls
-            Dim bodyCtls As ControlInfo = ControlInfo.GetControlInfo(ctl.Name)
-            If bodyCtls.Name = "lblRow" Then
-                If bodyCtls.Index = ci.Index Then
+            Dim ctlInfo As ControlInfo = ControlInfo.GetControlInfo(ctl.Name)
+            If ctlInfo.Name = "lblRow" Then
+                If ctlInfo.Index = ci.Index Then
                     CType(ctl, Label).Image = My.Resources.current_body_row
                 Else
                     CType(ctl, Label).Image = Nothing
@@ -152,47 +152,47 @@ Partial Public Class UcSeikyu
             Case Keys.Right
                 ''→はテキストボックスの末尾で有ればカラム移動
                 Dim ctl As TextBox = CType(ActiveControl, TextBox)
-                Dim cif As ControlInfo = ControlInfo.GetControlInfo(ctl.Name)
+                Dim ci As ControlInfo = ControlInfo.GetControlInfo(ctl.Name)
                 ' The column moves only when the caret sits at the end with nothing selected, so
                 ' normal caret movement inside the text still works. The last column wraps to the
                 ' first on the same row.
                 If ctl.SelectionLength <> 0 OrElse ctl.SelectionStart < ctl.Text.Length Then Exit Select
-                ''現在のカラムインデックスを取得
-                Dim currentIdx As Integer
+                ''移動先のカラムインデックスを取得
+                Dim nextIdx As Integer
                 For i As Integer = 0 To BODY_COLNAMES.Length - 1
-                    If BODY_COLNAMES(i) = cif.Name Then
+                    If BODY_COLNAMES(i) = ci.Name Then
                         If i = BODY_COLNAMES.Length - 1 Then
-                            currentIdx = 0
+                            nextIdx = 0
                         Else
-                            currentIdx = i + 1
+                            nextIdx = i + 1
                         End If
                         Exit For
                     End If
                 Next
                 ''カラムを移動
-                FindBodyControl(Of Control)(BODY_COLNAMES(currentIdx), cif.Index).Focus()
+                FindBodyControl(Of Control)(BODY_COLNAMES(nextIdx), ci.Index).Focus()
 
             Case Keys.Left
                 ''←はテキストボックス先頭ならばカラム移動
                 Dim ctl As TextBox = CType(ActiveControl, TextBox)
-                Dim cif As ControlInfo = ControlInfo.GetControlInfo(ctl.Name)
+                Dim ci As ControlInfo = ControlInfo.GetControlInfo(ctl.Name)
                 ' Moves only with the caret at position 0 and no selection; the first column wraps
                 ' to the last.
                 If ctl.SelectionLength <> 0 OrElse ctl.SelectionStart <> 0 Then Exit Select
-                ''現在のカラムインデックスを取得
-                Dim currentIdx As Integer
+                ''移動先のカラムインデックスを取得
+                Dim prevIdx As Integer
                 For i As Integer = 0 To BODY_COLNAMES.Length - 1
-                    If BODY_COLNAMES(i) = cif.Name Then
+                    If BODY_COLNAMES(i) = ci.Name Then
                         If i = 0 Then
-                            currentIdx = BODY_COLNAMES.Length - 1
+                            prevIdx = BODY_COLNAMES.Length - 1
                         Else
-                            currentIdx = i - 1
+                            prevIdx = i - 1
                         End If
                         Exit For
                     End If
                 Next
                 ''カラムを移動
-                FindBodyControl(Of Control)(BODY_COLNAMES(currentIdx), cif.Index).Focus()
+                FindBodyControl(Of Control)(BODY_COLNAMES(prevIdx), ci.Index).Focus()
 
         End Select
 
@@ -246,7 +246,7 @@ Partial Public Class UcSeikyu
     ''' <returns>成否</returns>
     ''' <remarks>エラー時はMSG表示</remarks>
     Private Function SetTotalCalcKingaku() As Boolean
-        Dim lGoKei As Decimal
+        Dim dGoKei As Decimal
         Dim bIsKinNull As Boolean = True
         For Each ctl As Control In pnlBody.Controls
             Dim ci As ControlInfo = ControlInfo.GetControlInfo(ctl.Name)
@@ -254,11 +254,11 @@ Partial Public Class UcSeikyu
                 ' Only indexed txtKin_N boxes are summed; IsBody excludes a txtKin without a row
                 ' number.
                 If ci.Name = "txtKin" Then
-                    Dim cntxtKin As CsControl.CsNumericTextBox = CType(ctl, CsControl.CsNumericTextBox)
+                    Dim txtKin As CsControl.CsNumericTextBox = CType(ctl, CsControl.CsNumericTextBox)
                     ' Blank amounts are skipped, but an entered 0 still counts, so the totals are
                     ' shown rather than cleared.
-                    If Not cntxtKin.ValueIsNull Then
-                        lGoKei += cntxtKin.Value
+                    If Not txtKin.ValueIsNull Then
+                        dGoKei += txtKin.Value
                         bIsKinNull = False   ''全て未入力ならばTrueが残る
                     End If
                 End If
@@ -273,25 +273,25 @@ Partial Public Class UcSeikyu
                 Select Case _iZeiKbn
                     ''非課税ならば小計金額合計がそのまま合計になる
                     Case Constant.ZeiKbn.Nashi.Cd
-                        txtShokei.Value = lGoKei
+                        txtShokei.Value = dGoKei
                         txtZei.Value = Decimal.Zero
-                        txtGokei.Value = lGoKei
+                        txtGokei.Value = dGoKei
                         ''内税ならば小計金額合計が合計になる
                     Case Constant.ZeiKbn.Uchi.Cd
-                        txtShokei.Value = lGoKei
+                        txtShokei.Value = dGoKei
                         ' Tax is already inside the line amounts, so the tax box stays blank and
                         ' the total equals the sum.
                         txtZei.ValueIsNull = True
-                        txtGokei.Value = lGoKei
+                        txtGokei.Value = dGoKei
                         ''外税ならば消費税を計算したのちそれらを合計した金額が合計になる
                     Case Constant.ZeiKbn.Soto.Cd
                         Dim zeikin As Decimal
                         ' Added tax is the rounded sum times the rate in percent: sum 10,000 at
                         ' rate 10 gives tax 1,000 and total 11,000.
-                        zeikin = Marume(lGoKei * (_dZeiritu / 100), _iZeiMarumeKbn, 0)
-                        txtShokei.Value = lGoKei
+                        zeikin = Marume(dGoKei * (_dZeiritu / 100), _iZeiMarumeKbn, 0)
+                        txtShokei.Value = dGoKei
                         txtZei.Value = zeikin
-                        txtGokei.Value = lGoKei + zeikin
+                        txtGokei.Value = dGoKei + zeikin
                 End Select
                 lblGokei.Text = String.Format("\{0}-", txtGokei.Text)  ''合計ラベル
             Catch err As ArgumentOutOfRangeException

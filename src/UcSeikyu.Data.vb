@@ -202,7 +202,7 @@ Partial Public Class UcSeikyu
         Dim bodyRow As DsData.SeikyuBodyRow
         For i As Integer = 1 To BODY_MAXROW
             Dim txtNo As CsTextBox = Me.FindBodyControl(Of CsTextBox)("txtNo", i)
-            Dim txtHinBan As CsTextBox = Me.FindBodyControl(Of CsTextBox)("txtHinNm", i)
+            Dim txtHinNm As CsTextBox = Me.FindBodyControl(Of CsTextBox)("txtHinNm", i)
             Dim txtSuu As CsNumericTextBox = Me.FindBodyControl(Of CsNumericTextBox)("txtSuu", i)
             Dim txtTani As CsTextBox = Me.FindBodyControl(Of CsTextBox)("txtTani", i)
             Dim txtTanka As CsNumericTextBox = Me.FindBodyControl(Of CsNumericTextBox)("txtTanka", i)
@@ -213,14 +213,14 @@ Partial Public Class UcSeikyu
             bodyRow = dtBody.FindByBunshoKbnBunshoCdGyoNo(hedRow.BunshoKbn, hedRow.BunshoCd, i)
             If bodyRow Is Nothing Then
                 txtNo.Text = String.Empty
-                txtHinBan.Text = String.Empty
+                txtHinNm.Text = String.Empty
                 txtSuu.ValueIsNull = True
                 txtTani.Text = String.Empty
                 txtTanka.ValueIsNull = True
                 txtKin.ValueIsNull = True
             Else
                 txtNo.Text = bodyRow.NoStr
-                txtHinBan.Text = bodyRow.HinNm
+                txtHinNm.Text = bodyRow.HinNm
                 txtTani.Text = bodyRow.MeiTani
                 If bodyRow.IsMeiSuuNull Then
                     txtSuu.ValueIsNull = True
@@ -313,7 +313,7 @@ Partial Public Class UcSeikyu
         Dim bodyRow As DsData.SeikyuBodyRow
         For i As Integer = 1 To BODY_MAXROW
             Dim txtNo As CsTextBox = Me.FindBodyControl(Of CsTextBox)("txtNo", i)
-            Dim txtHinBan As CsTextBox = Me.FindBodyControl(Of CsTextBox)("txtHinNm", i)
+            Dim txtHinNm As CsTextBox = Me.FindBodyControl(Of CsTextBox)("txtHinNm", i)
             Dim txtTani As CsTextBox = Me.FindBodyControl(Of CsTextBox)("txtTani", i)
             Dim txtTanka As CsNumericTextBox = Me.FindBodyControl(Of CsNumericTextBox)("txtTanka", i)
             Dim txtSuu As CsNumericTextBox = Me.FindBodyControl(Of CsNumericTextBox)("txtSuu", i)
@@ -321,7 +321,7 @@ Partial Public Class UcSeikyu
 
             bodyRow = dtBody.NewSeikyuBodyRow
             bodyRow.NoStr = txtNo.Text
-            bodyRow.HinNm = txtHinBan.Text
+            bodyRow.HinNm = txtHinNm.Text
             bodyRow.MeiTani = txtTani.Text
             If Not txtSuu.ValueIsNull Then bodyRow.MeiSuu = txtSuu.Value
             If Not txtTanka.ValueIsNull Then bodyRow.MeiTanka = txtTanka.Value
@@ -475,10 +475,10 @@ Partial Public Class UcSeikyu
     Private Sub dtpSeikyuDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpSeikyuDate.ValueChanged
         '請求日の変更時に消費税の再計算とラベル表示を行う
 
-        Dim zei As Decimal = Me.GetZeiritu(Me.dtpSeikyuDate.Value)
+        Dim zeiritu As Decimal = Me.GetZeiritu(Me.dtpSeikyuDate.Value)
         ' The totals are recalculated only when the new date falls under a different tax rate.
-        If Me._dZeiritu <> zei Then
-            Me._dZeiritu = zei
+        If Me._dZeiritu <> zeiritu Then
+            Me._dZeiritu = zeiritu
             Me.SetTotalCalcKingaku()
             Me.SetZeiLabelStr()
         End If

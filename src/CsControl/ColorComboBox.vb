@@ -83,26 +83,26 @@ Public Class ColorComboBox
     ''' The text and fill rectangles take the full item width, so they run past the right edge.
     ''' </summary>
     Protected Overrides Sub OnDrawItem(ByVal e As System.Windows.Forms.DrawItemEventArgs)
-        'IDの描画
+        '描画領域
         Dim bx As Single = e.Bounds.Left
         Dim by As Single = e.Bounds.Top
-        'ID
-        Dim recId As RectangleF = New RectangleF(bx, _
+        '色１
+        Dim recSwatch1 As RectangleF = New RectangleF(bx, _
           by, _
           e.Bounds.Width * 0.15, _
           e.Bounds.Height)
-        '色１         
-        Dim recColor1 As RectangleF = New RectangleF(recId.Right, _
+        '色２
+        Dim recSwatch2 As RectangleF = New RectangleF(recSwatch1.Right, _
           e.Bounds.Top, _
           e.Bounds.Width * 0.15, _
           e.Bounds.Height)
-        '色２
-        Dim recColor2 As RectangleF = New RectangleF(recColor1.Right + e.Bounds.Width * 0.1, _
+        'テキスト
+        Dim recText As RectangleF = New RectangleF(recSwatch2.Right + e.Bounds.Width * 0.1, _
           e.Bounds.Top, _
           e.Bounds.Width, _
           e.Bounds.Height)
-        'テキスト
-        Dim recText As RectangleF = New RectangleF(recColor1.Right, _
+        '背景
+        Dim recBack As RectangleF = New RectangleF(recSwatch2.Right, _
           e.Bounds.Top, _
           e.Bounds.Width, _
           e.Bounds.Height)
@@ -152,10 +152,10 @@ Public Class ColorComboBox
                 fc = Me.ForeColor
             End If
             Using backBrush As SolidBrush = New SolidBrush(bc)
-                e.Graphics.FillRectangle(backBrush, recText)
+                e.Graphics.FillRectangle(backBrush, recBack)
             End Using
             Using foreBrush As SolidBrush = New SolidBrush(fc)
-                e.Graphics.DrawString(text, e.Font, foreBrush, recColor2, sf)
+                e.Graphics.DrawString(text, e.Font, foreBrush, recText, sf)
             End Using
             sf.Dispose()
 
@@ -163,36 +163,36 @@ Public Class ColorComboBox
             '--- 色見本
 
             '色１
-            Dim colorText As Object = Items(e.Index)
+            Dim colorValue As Object = Items(e.Index)
             If DataSource IsNot Nothing Then
                 Dim pdc As PropertyDescriptorCollection = Me.BindingContext(DataSource).GetItemProperties()
                 Dim pd As PropertyDescriptor = pdc(Me.ColorMember1)
                 If pd IsNot Nothing Then
-                    colorText = pd.GetValue(Items(e.Index))
+                    colorValue = pd.GetValue(Items(e.Index))
                 End If
             End If
             ' The value must be a boxed Color or Nothing, or CType throws. When unbound, the item
             ' itself is cast, so unbound items must be Color values. Nothing gives Color.Empty,
             ' which has alpha 0 and paints nothing visible.
-            c1 = If(colorText Is Nothing, Drawing.Color.Empty, CType(colorText, Color))
+            c1 = If(colorValue Is Nothing, Drawing.Color.Empty, CType(colorValue, Color))
 
             Using backBrush As SolidBrush = New SolidBrush(c1)
-                e.Graphics.FillRectangle(backBrush, recId)
+                e.Graphics.FillRectangle(backBrush, recSwatch1)
             End Using
 
             '色２
-            colorText = Items(e.Index)
+            colorValue = Items(e.Index)
             If DataSource IsNot Nothing Then
                 Dim pdc As PropertyDescriptorCollection = Me.BindingContext(DataSource).GetItemProperties()
                 Dim pd As PropertyDescriptor = pdc(Me.ColorMember2)
                 If pd IsNot Nothing Then
-                    colorText = pd.GetValue(Items(e.Index))
+                    colorValue = pd.GetValue(Items(e.Index))
                 End If
             End If
             ' Same rules as the first swatch, using ColorMember2.
-            Dim c2 As Color = If(colorText Is Nothing, Drawing.Color.Empty, CType(colorText, Color))
+            Dim c2 As Color = If(colorValue Is Nothing, Drawing.Color.Empty, CType(colorValue, Color))
             Using backBrush As SolidBrush = New SolidBrush(c2)
-                e.Graphics.FillRectangle(backBrush, recColor1)
+                e.Graphics.FillRectangle(backBrush, recSwatch2)
             End Using
         End If
 

@@ -99,20 +99,20 @@ Public Class FrmPrintDialog
         SetControlToPrinterSetting()
         SerializaPrinterSetting()
 
-        Dim outputType As New OutputEventArgs()
+        Dim args As New OutputEventArgs()
         If sender.Equals(cmdPrn) = True Then
-            outputType.OutputKbn = OutputEventArgs.OutputType.Print
+            args.OutputKbn = OutputEventArgs.OutputType.Print
         ElseIf sender.Equals(cmdPreview) = True Then
-            outputType.OutputKbn = OutputEventArgs.OutputType.Preview
+            args.OutputKbn = OutputEventArgs.OutputType.Preview
         ElseIf sender.Equals(cmdFile) = True Then
-            outputType.OutputKbn = OutputEventArgs.OutputType.File
+            args.OutputKbn = OutputEventArgs.OutputType.File
         End If
         ' The caller receives this same settings instance and the dialog itself. The dialog stays
         ' open after raising the event.
-        outputType.PrinterSettings = _PrinterSettings
-        outputType.PrintDialog = Me
+        args.PrinterSettings = _PrinterSettings
+        args.PrintDialog = Me
 
-        RaiseEvent OutputClick(outputType)
+        RaiseEvent OutputClick(args)
     End Sub
 
     'Exit 押下

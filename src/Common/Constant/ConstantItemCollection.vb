@@ -35,7 +35,7 @@ Public Class ConstantItemCollection(Of TValue As KantanSeikyusho.Common.Constant
     End Function
 
 #Region "IClone関連"
-    Private Function System_CloneObject() As Object Implements System.ICloneable.Clone
+    Private Function Clone() As Object Implements System.ICloneable.Clone
         ' A list of its own: a member-wise clone would share the item array with this one.
         Dim copy As New ConstantItemCollection(Of TValue)
         copy.AddRange(Me)
