@@ -347,14 +347,12 @@ Public Class FrmMain
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub cmdTokAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdTokAdd.Click
-        Dim iTokCd As Integer
         ' Passing -1 in place of a customer code opens the dialog for a new customer.
         Using tok As New FrmTokDialog(Me, -1)
             tok.SelectTok = False
             If tok.ShowDialog() <> Windows.Forms.DialogResult.OK Then
                 Exit Sub
             End If
-            iTokCd = tok.TokCd
         End Using
         Me.TokDataChanged()
     End Sub
@@ -851,9 +849,9 @@ Public Class FrmMain
         ElseIf rdoTokKana_Wa.Checked Then
             kanaType = KanaSearchType.Wa
         ElseIf rdoTokKana_Other.Checked Then
-            ' With 全 checked no branch matches and kanaType keeps its default value.
             kanaType = KanaSearchType.Other
         End If
+        ' With 全 checked no branch matches and kanaType keeps its default value.
         Dim sSql As String = String.Empty
 
         'かな検索条件文字(sql)

@@ -49,7 +49,7 @@ Public Class RptHgAtena
                     Me.Fields("TokAddr").Value = Report.ReportTool.StringConnectCrLf(rowTok.TokAddr1, rowTok.TokAddr2)
                     Me.Fields("TokNm").Value = Report.ReportTool.StringConnectCrLf(rowTok.TokNm1, rowTok.TokNm2) & " " & rowTok.TokKeisho
 
-                    Dim strBarCd As String = Report.ReportTool.PostBarcode.ConvPostAddrNo(rowTok.TokYubinNo.ToString, rowTok.TokAddr1.ToString.Trim & rowTok.TokAddr2.ToString.Trim)
+                    Dim strBarCd As String = Report.ReportTool.PostBarcode.ConvPostAddrNo(rowTok.TokYubinNo, rowTok.TokAddr1.Trim & rowTok.TokAddr2.Trim)
                     ' Results longer than 20 characters leave BarCd unset, so no postal barcode
                     ' prints rather than a wrong one.
                     If strBarCd.Length <= 20 Then Me.Fields("BarCd").Value = strBarCd

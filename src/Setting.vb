@@ -49,12 +49,10 @@ Public Class Setting
         If IsExistFile() Then
             Using fs As New FileStream(XMLPATH, FileMode.Open, FileAccess.Read)
                 Try
-                    Dim obj As Object
                     Dim serializer As New XmlSerializer(GetType(Setting))
-                    obj = serializer.Deserialize(fs)
                     ' Load swaps in a new object. References to Instance taken earlier still point
                     ' to the old settings.
-                    _Instance = CType(obj, Setting)
+                    _Instance = CType(serializer.Deserialize(fs), Setting)
                 Catch ex As Exception
                     ' A file that cannot be parsed is reported, then replaced in memory by
                     ' defaults. The next Save overwrites it with those defaults.

@@ -3,7 +3,7 @@ Public Class UcAtenaFusho
     '---------------------------------------------------------------------
     '   初期化
     '---------------------------------------------------------------------
-    Public Sub Initialize
+    Public Sub Initialize()
 
         '-- クリックイベント登録 ----------------------
         AddHandler pnlTok.Click, AddressOf TokClick

@@ -163,8 +163,7 @@ Public Class UcOkurijo
 
 
     Private Sub TokClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim cd As String = ParentForm.SeikyuHedRow.TokCd
-        Using frm As New FrmTokDialog(ParentForm, cd)
+        Using frm As New FrmTokDialog(ParentForm, ParentForm.SeikyuHedRow.TokCd)
             ' Only an OK result refreshes the customer data. Exit Sub inside Using still disposes
             ' the dialog.
             If frm.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
@@ -174,8 +173,7 @@ Public Class UcOkurijo
     End Sub
 
     Private Sub JishaClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim cd As String = ParentForm.SeikyuHedRow.JishaCd
-        Using frm As New FrmJishaListDialog(ParentForm, cd)
+        Using frm As New FrmJishaListDialog(ParentForm, ParentForm.SeikyuHedRow.JishaCd)
             ' The dialog result is ignored here, so the sender data is refreshed however the list
             ' dialog closes.
             frm.ShowDialog()

@@ -89,7 +89,6 @@ Partial Public Class UcSeikyu
         FindBodyControl(Of CsTextBox)("txtHinNm", ci.Index).Text = String.Empty    ''品名
         FindBodyControl(Of CsNumericTextBox)("txtSuu", ci.Index).ValueIsNull = True    ''数量
         FindBodyControl(Of CsTextBox)("txtTani", ci.Index).Text = String.Empty    ''単位
-        FindBodyControl(Of CsNumericTextBox)("txtSuu", ci.Index).ValueIsNull = True    ''数量
         FindBodyControl(Of CsNumericTextBox)("txtTanka", ci.Index).ValueIsNull = True    ''単価
         FindBodyControl(Of CsNumericTextBox)("txtKin", ci.Index).ValueIsNull = True    ''金額
 
@@ -210,7 +209,7 @@ Partial Public Class UcSeikyu
     ''' <returns>成否</returns>
     ''' <remarks>エラー時はMSG表示</remarks>
     Private Function SetBodyCaclKingaku(ByVal index As Integer) As Boolean
-        Dim dSuu As decimal?, dTanka As decimal?
+        Dim dSuu As Decimal?, dTanka As Decimal?
         Dim txtSuu As CsControl.CsNumericTextBox = CType(pnlBody.Controls.Find(String.Format("txtSuu_{0}", index), False)(0), CsControl.CsNumericTextBox)
         If Not txtSuu.ValueIsNull Then
             dSuu = txtSuu.Value
@@ -368,10 +367,9 @@ Partial Public Class UcSeikyu
     ''' 税込金額から消費税を抜いた金額を計算します（内税の場合）
     ''' </summary>
     Public Function CalcKomiToNuki(dZeikomiKin As Decimal) As Decimal
-        Dim dZei As Decimal = 0
         ' Tax inside an included amount K is K − K / (1 + rate/100), rounded with the tax rounding
         ' kind: K = 11,000 at rate 10 gives 11,000 − 10,000 = 1,000, so 10,000 is returned.
-        dZei = Marume((CDec(dZeikomiKin) - (CDec(dZeikomiKin) / (1 + _dZeiritu / 100))), _iZeiMarumeKbn, 0)
+        Dim dZei As Decimal = Marume((dZeikomiKin - (dZeikomiKin / (1 + _dZeiritu / 100))), _iZeiMarumeKbn, 0)
         Return dZeikomiKin - dZei
     End Function
 

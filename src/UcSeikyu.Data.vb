@@ -21,8 +21,8 @@ Partial Public Class UcSeikyu
         ' Only controls registered here are checked by IsOriginalValueChanged. Controls outside
         ' this list and outside pnlBody are not tracked.
         With Me._ctrlModifiedCheck
-            .Items.Add(DirectCast(Me.dtpSeikyuDate, Nicevision.NvControls.CustomInterface.IOriginalValueChanged))
-            .Items.Add(DirectCast(Me.txtSeiKenmei, Nicevision.NvControls.CustomInterface.IOriginalValueChanged))
+            .Items.Add(Me.dtpSeikyuDate)
+            .Items.Add(Me.txtSeiKenmei)
             For Each ctrl As Control In Me.pnlBody.Controls
                 If TypeOf ctrl Is Nicevision.NvControls.CustomInterface.IOriginalValueChanged Then
                     .Items.Add(DirectCast(ctrl, Nicevision.NvControls.CustomInterface.IOriginalValueChanged))

@@ -212,10 +212,9 @@ Public Class ColorComboBox
         '■Enterで次の項目へ移動する 
         If e.KeyCode = Keys.Enter AndAlso _IsEnterToNextControl Then
             'Shift+Enterの時は、逆順
-            Dim forward As Boolean = If(e.Modifiers <> Keys.Shift, True, False)
 
             'SelectNextControlメソッドを呼び出す
-            Me.FindForm.SelectNextControl(Me, forward, True, True, True)
+            Me.FindForm.SelectNextControl(Me, e.Modifiers <> Keys.Shift, True, True, True)
 
             ' The base handler still runs, but KeyDown handlers see the key as handled.
             e.Handled = True

@@ -59,10 +59,9 @@ Public Class CustumPaper
     If 0 <> OpenPrinter(sPrinterNm, hPrinter, defs) Then
       Try
         '用紙情報の設定
-        Dim FORM_NAME As String = sPaperName
         Dim form As New FORM_INFO_1()
         form.Flags = 0
-        form.pName = FORM_NAME
+        form.pName = sPaperName
         ' FORM_INFO_1 measures in thousandths of a millimetre, so 210 x 297 mm becomes 210000 x
         ' 297000.
         form.Size.width = paperSize_mm.Width * 1000

@@ -316,8 +316,7 @@ Public Class FrmPrintDialog
                 CsPrinterSettings.Serializer()
 
                 'シリアル化されたオブジェクトを逆シリアル化する
-                Dim obj As Object = serializer.Deserialize(fs)
-                _PrinterSettings = CType(obj, CsPrinterSettings)
+                _PrinterSettings = CType(serializer.Deserialize(fs), CsPrinterSettings)
             Catch ex As InvalidOperationException
                 MessageBox.Show(ex.ToString())
             Finally

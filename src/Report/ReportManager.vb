@@ -187,7 +187,7 @@ Namespace Report
             If Not CustumPaper.IsExistPaper(e.PrinterSettings, rpPaper.PaperSize_inch100) Then
 
                 ' 封筒を追加
-                CustumPaper.MakeCustomPaper(e.PrinterSettings.PrinterName, ReportPaperType.Futo3Tate.PaperName,
+                CustumPaper.MakeCustomPaper(e.PrinterSettings.PrinterName, rpPaper.PaperName,
                                             rpPaper.PaperSize_mm)
 
             End If

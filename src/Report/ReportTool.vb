@@ -21,7 +21,7 @@ Namespace Report
         ''' </summary>
         Public Shared Sub SpacePadding(ByRef str1 As String, ByRef str2 As String)
             If String.IsNullOrEmpty(str1) OrElse String.IsNullOrEmpty(str2) Then Return
-            Dim sjis = System.Text.Encoding.GetEncoding("Shift_JIS")
+            Dim sjis = Common.Constant.Enc.ShiftJis
             Dim diff = sjis.GetByteCount(str1) - sjis.GetByteCount(str2)
             Dim pad = New String("　"c, Math.Abs(diff) \ 2) & If(Math.Abs(diff) Mod 2 = 1, " ", "")
             If diff > 0 Then str2 &= pad Else str1 &= pad
@@ -119,7 +119,7 @@ Namespace Report
                     If n >= 0 Then
                         cur = cur * 10 + n
                     Else
-                        total += If(cur = 0, 1, cur) * CInt(If(c = "十"c, 10, If(c = "百"c, 100, 1000)))
+                        total += If(cur = 0, 1, cur) * If(c = "十"c, 10, If(c = "百"c, 100, 1000))
                         cur = 0
                     End If
                 Next
