@@ -10,7 +10,7 @@ Partial Public Class UcSeikyu
 #Region "プライベートクラス"
 
     ''' <summary>
-    ''' 請求書出力項目クラス
+    ''' 明細コントロール名の解析結果
     ''' </summary>
     Private Class ControlInfo
         Public IsMidashi As Boolean = False

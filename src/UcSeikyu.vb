@@ -69,15 +69,12 @@ Partial Public Class UcSeikyu
     ''' </summary>
     Private _ctrlModifiedCheck As CsControl.ModifiedCheckControls
     ''' <summary>
-    ''' The rate is a Decimal, so amount times rate stays exact in base ten. For example 1000 × 0.08
-    ''' gives exactly 80, with no binary floating-point residue before rounding.
+    ''' The rate is a percentage (8 or 10) held as a Decimal, so amount × rate / 100 stays exact in
+    ''' base ten. For example 1000 × 8 / 100 gives exactly 80, with no binary floating-point residue
+    ''' before rounding.
     ''' </summary>
     Private _dZeiritu As Decimal                'コントロール呼び出し時ローカル変数(消費税率)
     Private _iZeiKbn As Integer                 'コントロール呼び出し時ローカル変数(消費税計算区分)
     Private _iZeiMarumeKbn As Integer           'コントロール呼び出し時ローカル変数(消費税まるめ区分)
-    ''' <summary>
-    ''' This Integer sits beside the tax settings above, but no values for it are defined in this
-    ''' class.
-    ''' </summary>
-    Private _iKinMarumeKbn As Integer
+    Private _iKinMarumeKbn As Integer           'コントロール呼び出し時ローカル変数(金額まるめ区分)
 End Class

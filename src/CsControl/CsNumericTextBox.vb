@@ -30,7 +30,7 @@ Public Class CsNumericTextBox
     End Sub
 
     ''' <summary>
-    ''' MyClassの値
+    ''' 生成時のImeMode(OnEnterでこれに戻す)
     ''' </summary>
     ''' <remarks></remarks>
     Private _imeDef As System.Windows.Forms.ImeMode = Me.ImeMode
